@@ -1,0 +1,904 @@
+using System;
+using AxHost = System.Windows.Forms.AxHost;
+using VideoCapture6AX;
+
+namespace AxVideoCapture6AX
+{
+    public partial class AxSymeTixVideoCapture6 : AxHost 
+    {
+        
+        /// <summary>
+        /// All wrapper methods are virtual, so a derived control can intercept a call. An override
+        /// that skips base keeps the null-ocx check only if it repeats it.
+        /// </summary>
+        public virtual int Audio_OutputDevice_GetBalance()
+        {
+            // ocx stays null until AttachInterfaces has cast the hosted control, so this check
+            // throws InvalidActiveXStateException naming the member and MethodInvoke. No call
+            // reaches the control before then. Every wrapper method below repeats the same guard
+            // with its own name.
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_GetBalance", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Audio_OutputDevice_GetBalance();
+            return retval;
+        }
+        public virtual int Audio_OutputDevice_GetVolume()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_GetVolume", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Audio_OutputDevice_GetVolume();
+            return retval;
+        }
+        public virtual void Audio_OutputDevice_SetBalance(int balance)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_SetBalance", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.Audio_OutputDevice_SetBalance(balance);
+        }
+        public virtual void Audio_OutputDevice_SetVolume(int volume)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_SetVolume", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.Audio_OutputDevice_SetVolume(volume);
+        }
+        public virtual void Background_Image_Clear()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Background_Image_Clear", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.Background_Image_Clear();
+        }
+        /// <summary>
+        /// filename is passed through unchecked, even if null or empty, and the control's bool
+        /// result is returned unchanged.
+        /// </summary>
+        public virtual bool Background_Image_SetFromFile(string filename)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Background_Image_SetFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.Background_Image_SetFromFile(filename);
+            return retval;
+        }
+        /// <summary>
+        /// filter goes to the control as given. Any handling of duplicates or empty names is the
+        /// control's, not the wrapper's.
+        /// </summary>
+        public virtual void DirectShow_Filters_Blacklist_Add(string filter)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_Blacklist_Add", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.DirectShow_Filters_Blacklist_Add(filter);
+        }
+        public virtual void DirectShow_Filters_Blacklist_Clear()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_Blacklist_Clear", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.DirectShow_Filters_Blacklist_Clear();
+        }
+        public virtual int DirectShow_Filters_GetCount()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.DirectShow_Filters_GetCount();
+            return retval;
+        }
+        /// <summary>
+        /// No bounds check is made here. index goes to the control as given, and any range rule or
+        /// failure for it is the control's own.
+        /// </summary>
+        public virtual string DirectShow_Filters_GetItem(int index)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
+            string retval = ocx.DirectShow_Filters_GetItem(index);
+            return retval;
+        }
+        /// <summary>
+        /// The wrapper enforces no order between this call and the ProblemFilters GetCount and
+        /// GetItem calls. Each one forwards independently.
+        /// </summary>
+        public virtual void DirectShow_Filters_ProblemFilters_Fill()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_Fill", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.DirectShow_Filters_ProblemFilters_Fill();
+        }
+        public virtual int DirectShow_Filters_ProblemFilters_GetCount()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.DirectShow_Filters_ProblemFilters_GetCount();
+            return retval;
+        }
+        /// <summary>
+        /// Same as DirectShow_Filters_GetItem: index is passed through unchecked.
+        /// </summary>
+        public virtual string DirectShow_Filters_ProblemFilters_GetItem(int index)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
+            string retval = ocx.DirectShow_Filters_ProblemFilters_GetItem(index);
+            return retval;
+        }
+        /// <summary>
+        /// pageType is passed unchanged, so a value outside the SymeTixPropertyPage members reaches
+        /// the control as an int.
+        /// </summary>
+        public virtual bool DirectShow_Filter_Has_Dialog(string name, VideoCapture6AX.SymeTixPropertyPage pageType)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.DirectShow_Filter_Has_Dialog(name, pageType);
+            return retval;
+        }
+        public virtual int DirectShow_Filter_Merit_Get(string name)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Merit_Get", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.DirectShow_Filter_Merit_Get(name);
+            return retval;
+        }
+        /// <summary>
+        /// Returns the control's bool result as is. The wrapper neither reads back nor caches the
+        /// merit, so DirectShow_Filter_Merit_Get always asks the control again.
+        /// </summary>
+        public virtual bool DirectShow_Filter_Merit_Set(string name, int merit)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Merit_Set", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.DirectShow_Filter_Merit_Set(name, merit);
+            return retval;
+        }
+        public virtual void DirectShow_Filter_Show_Dialog(string name, VideoCapture6AX.SymeTixPropertyPage pageType)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Show_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.DirectShow_Filter_Show_Dialog(name, pageType);
+        }
+        public virtual int Duration_Frames()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_Frames", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Duration_Frames();
+            return retval;
+        }
+        /// <summary>
+        /// Duration_Time and Duration_TimeS are separate control calls, each returning int. Neither
+        /// is computed from the other here.
+        /// </summary>
+        public virtual int Duration_Time()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_Time", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Duration_Time();
+            return retval;
+        }
+        public virtual int Duration_TimeS()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_TimeS", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Duration_TimeS();
+            return retval;
+        }
+        public virtual bool DV_Available()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DV_Available", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.DV_Available();
+            return retval;
+        }
+        /// <summary>
+        /// cmdID is forwarded unchanged, and the bool result is the control's own.
+        /// </summary>
+        public virtual bool DV_SendCommand(VideoCapture6AX.TxVFDVCommand cmdID)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("DV_SendCommand", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.DV_SendCommand(cmdID);
+            return retval;
+        }
+        public virtual bool Filter_Exists_Matroska_Muxer()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Exists_Matroska_Muxer", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.Filter_Exists_Matroska_Muxer();
+            return retval;
+        }
+        public virtual bool Filter_Supported_EVR()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Supported_EVR", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.Filter_Supported_EVR();
+            return retval;
+        }
+        public virtual bool Filter_Supported_VMR9()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Supported_VMR9", AxHost.ActiveXInvokeKind.MethodInvoke);
+            bool retval = ocx.Filter_Supported_VMR9();
+            return retval;
+        }
+        /// <summary>
+        /// Returns uint, where Frame_GetCurrentI returns int. A value from one must not be stored
+        /// in the other's type without a cast, which can change the value.
+        /// </summary>
+        public virtual uint Frame_GetCurrentH()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Frame_GetCurrentH", AxHost.ActiveXInvokeKind.MethodInvoke);
+            uint retval = ocx.Frame_GetCurrentH();
+            return retval;
+        }
+        /// <summary>
+        /// int counterpart of Frame_GetCurrentH.
+        /// </summary>
+        public virtual int Frame_GetCurrentI()
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Frame_GetCurrentI", AxHost.ActiveXInvokeKind.MethodInvoke);
+            int retval = ocx.Frame_GetCurrentI();
+            return retval;
+        }
+        /// <summary>
+        /// format and quality reach the control without range checks. The method returns nothing,
+        /// so any failure the control reports back can only arrive as an exception or through
+        /// OnOnError.
+        /// </summary>
+        public virtual void Frame_Save(string filename, VideoCapture6AX.SymeTixImageFormat format, int quality)
+        {
+            if (ocx == null) throw new AxHost.InvalidActiveXStateException("Frame_Save", AxHost.ActiveXInvokeKind.MethodInvoke);
+            ocx.Frame_Save(filename, format, quality);
+        }
+        /// <summary>
+        /// Connects the control's ISymeTixVideoCapture6Events connection point to a multicaster built
+        /// for this wrapper, so COM events can surface as the OnOn... events. Any exception is
+        /// discarded. The method calls still work after that, but no event is delivered and nothing
+        /// reports why.
+        /// </summary>
+        protected override void CreateSink()
+        {
+            try
+            {
+                eventMulticaster = new AxSymeTixVideoCapture6EventMulticaster(this);
+                 // The type given here is the event interface the connection point is looked up
+                 // by. If it changes, the multicaster passed as the sink must expose the same
+                 // interface, or the constructor fails and the catch hides it.
+                 cookie = new AxHost.ConnectionPointCookie(ocx, eventMulticaster, typeof(VideoCapture6AX.ISymeTixVideoCapture6Events));
+            }
+            catch (Exception)
+            {
+            }
+        }
+
+        /// <summary>
+        /// Breaks the connection made in CreateSink. Every exception is discarded, including any
+        /// raised when CreateSink made no connection, so teardown always runs to the end.
+        /// </summary>
+        protected override void DetachSink()
+        {
+            try
+            {
+                cookie.Disconnect();
+            }
+            catch (Exception)
+            {
+            }
+        }
+
+        /// <summary>
+        /// AxHost calls this after the control is created. It sets ocx, which every wrapper method
+        /// checks. A failed cast is swallowed, so ocx stays null and each later call throws
+        /// InvalidActiveXStateException instead of this method failing.
+        /// </summary>
+        protected override void AttachInterfaces()
+        {
+            try
+            {
+                ocx = (VideoCapture6AX.ISymeTixVideoCapture6)GetOcx();
+            }
+            catch (Exception)
+            {
+            }
+        }
+        
+        /// <summary>
+        /// A null event field means nobody subscribed, and the check skips the call. Handlers run
+        /// on the calling thread, in subscription order, and all get the same e. An exception from
+        /// one handler stops the ones after it and propagates to whoever called this method. The
+        /// other Raise methods follow the same rule.
+        /// </summary>
+        internal void RaiseOnOnChangedFrame(object sender, ISymeTixVideoCapture6Events_OnChangedFrameEvent e)
+        {
+            if (OnOnChangedFrame != null) OnOnChangedFrame(sender, e);
+        }
+        internal void RaiseOnOnChangedFrameI(object sender, ISymeTixVideoCapture6Events_OnChangedFrameIEvent e)
+        {
+            if (OnOnChangedFrameI != null) OnOnChangedFrameI(sender, e);
+        }
+        internal void RaiseOnOnDVDeviceEvent(object sender, ISymeTixVideoCapture6Events_OnDVDeviceEventEvent e)
+        {
+            if (OnOnDVDeviceEvent != null) OnOnDVDeviceEvent(sender, e);
+        }
+        internal void RaiseOnOnError(object sender, ISymeTixVideoCapture6Events_OnErrorEvent e)
+        {
+            if (OnOnError != null) OnOnError(sender, e);
+        }
+        internal void RaiseOnOnVideoFrameH(object sender, ISymeTixVideoCapture6Events_OnVideoFrameHEvent e)
+        {
+            if (OnOnVideoFrameH != null) OnOnVideoFrameH(sender, e);
+        }
+        internal void RaiseOnOnVideoFrameI(object sender, ISymeTixVideoCapture6Events_OnVideoFrameIEvent e)
+        {
+            if (OnOnVideoFrameI != null) OnOnVideoFrameI(sender, e);
+        }
+        internal void RaiseOnOnKeyDown(object sender, ISymeTixVideoCapture6Events_OnKeyDownEvent e)
+        {
+            if (OnOnKeyDown != null) OnOnKeyDown(sender, e);
+        }
+        internal void RaiseOnOnKeyUp(object sender, ISymeTixVideoCapture6Events_OnKeyUpEvent e)
+        {
+            if (OnOnKeyUp != null) OnOnKeyUp(sender, e);
+        }
+        internal void RaiseOnOnMotion(object sender, ISymeTixVideoCapture6Events_OnMotionEvent e)
+        {
+            if (OnOnMotion != null) OnOnMotion(sender, e);
+        }
+        internal void RaiseOnOnMouseLeftDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent e)
+        {
+            if (OnOnMouseLeftDoubleClick != null) OnOnMouseLeftDoubleClick(sender, e);
+        }
+        internal void RaiseOnOnMouseLeftDown(object sender, ISymeTixVideoCapture6Events_OnMouseLeftDownEvent e)
+        {
+            if (OnOnMouseLeftDown != null) OnOnMouseLeftDown(sender, e);
+        }
+        internal void RaiseOnOnMouseLeftUp(object sender, ISymeTixVideoCapture6Events_OnMouseLeftUpEvent e)
+        {
+            if (OnOnMouseLeftUp != null) OnOnMouseLeftUp(sender, e);
+        }
+        internal void RaiseOnOnMouseMiddleDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent e)
+        {
+            if (OnOnMouseMiddleDoubleClick != null) OnOnMouseMiddleDoubleClick(sender, e);
+        }
+        internal void RaiseOnOnMouseMiddleDown(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent e)
+        {
+            if (OnOnMouseMiddleDown != null) OnOnMouseMiddleDown(sender, e);
+        }
+        internal void RaiseOnOnMouseMiddleUp(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent e)
+        {
+            if (OnOnMouseMiddleUp != null) OnOnMouseMiddleUp(sender, e);
+        }
+        internal void RaiseOnOnMouseRightDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent e)
+        {
+            if (OnOnMouseRightDoubleClick != null) OnOnMouseRightDoubleClick(sender, e);
+        }
+        internal void RaiseOnOnMouseRightDown(object sender, ISymeTixVideoCapture6Events_OnMouseRightDownEvent e)
+        {
+            if (OnOnMouseRightDown != null) OnOnMouseRightDown(sender, e);
+        }
+        internal void RaiseOnOnMouseRightUp(object sender, ISymeTixVideoCapture6Events_OnMouseRightUpEvent e)
+        {
+            if (OnOnMouseRightUp != null) OnOnMouseRightUp(sender, e);
+        }
+        internal void RaiseOnOnMouseWheelDown(object sender, ISymeTixVideoCapture6Events_OnMouseWheelDownEvent e)
+        {
+            if (OnOnMouseWheelDown != null) OnOnMouseWheelDown(sender, e);
+        }
+        internal void RaiseOnOnMouseWheelUp(object sender, ISymeTixVideoCapture6Events_OnMouseWheelUpEvent e)
+        {
+            if (OnOnMouseWheelUp != null) OnOnMouseWheelUp(sender, e);
+        }
+        internal void RaiseOnOnMouseX1DoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent e)
+        {
+            if (OnOnMouseX1DoubleClick != null) OnOnMouseX1DoubleClick(sender, e);
+        }
+        internal void RaiseOnOnMouseX1Down(object sender, ISymeTixVideoCapture6Events_OnMouseX1DownEvent e)
+        {
+            if (OnOnMouseX1Down != null) OnOnMouseX1Down(sender, e);
+        }
+        internal void RaiseOnOnMouseX1Up(object sender, ISymeTixVideoCapture6Events_OnMouseX1UpEvent e)
+        {
+            if (OnOnMouseX1Up != null) OnOnMouseX1Up(sender, e);
+        }
+        internal void RaiseOnOnMouseX2DoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent e)
+        {
+            if (OnOnMouseX2DoubleClick != null) OnOnMouseX2DoubleClick(sender, e);
+        }
+        internal void RaiseOnOnMouseX2Down(object sender, ISymeTixVideoCapture6Events_OnMouseX2DownEvent e)
+        {
+            if (OnOnMouseX2Down != null) OnOnMouseX2Down(sender, e);
+        }
+        internal void RaiseOnOnMouseX2Up(object sender, ISymeTixVideoCapture6Events_OnMouseX2UpEvent e)
+        {
+            if (OnOnMouseX2Up != null) OnOnMouseX2Up(sender, e);
+        }
+        /// <summary>
+        /// OnStart and OnStop carry no data of their own and use plain EventArgs.
+        /// </summary>
+        internal void RaiseOnOnStart(object sender, EventArgs e)
+        {
+            if (OnOnStart != null) OnOnStart(sender, e);
+        }
+        internal void RaiseOnOnStop(object sender, EventArgs e)
+        {
+            if (OnOnStop != null) OnOnStop(sender, e);
+        }
+        internal void RaiseOnOnTVTunerTuneChannels(object sender, ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent e)
+        {
+            if (OnOnTVTunerTuneChannels != null) OnOnTVTunerTuneChannels(sender, e);
+        }
+        internal void RaiseOnOnAudioVUMeterImageS1H(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent e)
+        {
+            if (OnOnAudioVUMeterImageS1H != null) OnOnAudioVUMeterImageS1H(sender, e);
+        }
+        internal void RaiseOnOnAudioVUMeterImageS1I(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1IEvent e)
+        {
+            if (OnOnAudioVUMeterImageS1I != null) OnOnAudioVUMeterImageS1I(sender, e);
+        }
+        internal void RaiseOnOnAudioVUMeterImageS2H(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2HEvent e)
+        {
+            if (OnOnAudioVUMeterImageS2H != null) OnOnAudioVUMeterImageS2H(sender, e);
+        }
+        internal void RaiseOnOnAudioVUMeterImageS2I(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2IEvent e)
+        {
+            if (OnOnAudioVUMeterImageS2I != null) OnOnAudioVUMeterImageS2I(sender, e);
+        }
+        internal void RaiseOnOnAudioVUMeterValues(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEvent e)
+        {
+            if (OnOnAudioVUMeterValues != null) OnOnAudioVUMeterValues(sender, e);
+        }
+    }
+
+    /// <summary>
+    /// All fields are public and writable. Every handler of one raise gets this same instance, so a
+    /// field changed by one handler is what later handlers see.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnChangedFrameEvent
+    {
+        public uint hDiff;
+        public uint hFrame;
+        public int diffTop;
+        public int diffLeft;
+        public int diffHeight;
+        public int diffWidth;
+        public int frameHeight;
+        public int frameWidth;
+        public double diffPercent;
+        public double changedPerc;
+        public ISymeTixVideoCapture6Events_OnChangedFrameEvent(uint hDiff, uint hFrame, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
+        {
+            this.hDiff = hDiff;
+            this.hFrame = hFrame;
+            this.diffTop = diffTop;
+            this.diffLeft = diffLeft;
+            this.diffHeight = diffHeight;
+            this.diffWidth = diffWidth;
+            this.frameHeight = frameHeight;
+            this.frameWidth = frameWidth;
+            this.diffPercent = diffPercent;
+            this.changedPerc = changedPerc;
+        }
+    }
+    /// <summary>
+    /// Carries the same fields as ISymeTixVideoCapture6Events_OnChangedFrameEvent, except that hFrame
+    /// and hDiff are int rather than uint.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnChangedFrameIEvent
+    {
+        public int hFrame;
+        public int hDiff;
+        public int diffTop;
+        public int diffLeft;
+        public int diffHeight;
+        public int diffWidth;
+        public int frameHeight;
+        public int frameWidth;
+        public double diffPercent;
+        public double changedPerc;
+        /// <summary>
+        /// hFrame comes before hDiff here, the reverse of the uint variant's constructor.
+        /// </summary>
+        public ISymeTixVideoCapture6Events_OnChangedFrameIEvent(int hFrame, int hDiff, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
+        {
+            this.hFrame = hFrame;
+            this.hDiff = hDiff;
+            this.diffTop = diffTop;
+            this.diffLeft = diffLeft;
+            this.diffHeight = diffHeight;
+            this.diffWidth = diffWidth;
+            this.frameHeight = frameHeight;
+            this.frameWidth = frameWidth;
+            this.diffPercent = diffPercent;
+            this.changedPerc = changedPerc;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnDVDeviceEventEvent
+    {
+        public int eventCode;
+        public ISymeTixVideoCapture6Events_OnDVDeviceEventEvent(int eventCode)
+        {
+            this.eventCode = eventCode;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnErrorEvent
+    {
+        public string errorText;
+        public ISymeTixVideoCapture6Events_OnErrorEvent(string errorText)
+        {
+            this.errorText = errorText;
+        }
+    }
+    /// <summary>
+    /// frame is uint here and int in ISymeTixVideoCapture6Events_OnVideoFrameIEvent. The two classes
+    /// are otherwise alike, and each value must stay in the type its event declares.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnVideoFrameHEvent
+    {
+        public uint frame;
+        public int startTime;
+        public int stopTime;
+        public ISymeTixVideoCapture6Events_OnVideoFrameHEvent(uint frame, int startTime, int stopTime)
+        {
+            this.frame = frame;
+            this.startTime = startTime;
+            this.stopTime = stopTime;
+        }
+    }
+    /// <summary>
+    /// int counterpart of ISymeTixVideoCapture6Events_OnVideoFrameHEvent. startTime and stopTime are
+    /// int in both.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnVideoFrameIEvent
+    {
+        public int frame;
+        public int startTime;
+        public int stopTime;
+        public ISymeTixVideoCapture6Events_OnVideoFrameIEvent(int frame, int startTime, int stopTime)
+        {
+            this.frame = frame;
+            this.startTime = startTime;
+            this.stopTime = stopTime;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnKeyDownEvent
+    {
+        /// <summary>
+        /// key is a short, as the control's event declares. It is not a Windows Forms Keys value.
+        /// </summary>
+        public short key;
+        public int pressedCount;
+        public ISymeTixVideoCapture6Events_OnKeyDownEvent(short key, int pressedCount)
+        {
+            this.key = key;
+            this.pressedCount = pressedCount;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnKeyUpEvent
+    {
+        public short key;
+        public int pressedCount;
+        public ISymeTixVideoCapture6Events_OnKeyUpEvent(short key, int pressedCount)
+        {
+            this.key = key;
+            this.pressedCount = pressedCount;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMotionEvent
+    {
+        public int level;
+        /// <summary>
+        /// matrix arrives as the string the control sends and is stored without parsing.
+        /// </summary>
+        public string matrix;
+        public ISymeTixVideoCapture6Events_OnMotionEvent(int level, string matrix)
+        {
+            this.level = level;
+            this.matrix = matrix;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseLeftDownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseLeftDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseLeftUpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseLeftUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseRightDownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseRightDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseRightUpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseRightUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    /// <summary>
+    /// Unlike the other mouse event classes, which carry only position and modifier keys, the wheel
+    /// events also carry the state of all five mouse buttons and an int value.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnMouseWheelDownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public bool mouseLeft;
+        public bool mouseRight;
+        public bool mouseMiddle;
+        public bool mouseX1;
+        public bool mouseX2;
+        public int value;
+        /// <summary>
+        /// Eleven positional parameters, several of them bool in a row. A swapped argument still
+        /// compiles, so order must match the field list exactly.
+        /// </summary>
+        public ISymeTixVideoCapture6Events_OnMouseWheelDownEvent(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+            this.mouseLeft = mouseLeft;
+            this.mouseRight = mouseRight;
+            this.mouseMiddle = mouseMiddle;
+            this.mouseX1 = mouseX1;
+            this.mouseX2 = mouseX2;
+            this.value = value;
+        }
+    }
+    /// <summary>
+    /// Same shape as ISymeTixVideoCapture6Events_OnMouseWheelDownEvent. The two are separate types, so
+    /// a handler for one cannot be attached to the other.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnMouseWheelUpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public bool mouseLeft;
+        public bool mouseRight;
+        public bool mouseMiddle;
+        public bool mouseX1;
+        public bool mouseX2;
+        public int value;
+        public ISymeTixVideoCapture6Events_OnMouseWheelUpEvent(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+            this.mouseLeft = mouseLeft;
+            this.mouseRight = mouseRight;
+            this.mouseMiddle = mouseMiddle;
+            this.mouseX1 = mouseX1;
+            this.mouseX2 = mouseX2;
+            this.value = value;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX1DownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX1DownEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX1UpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX1UpEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX2DownEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX2DownEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+    public class ISymeTixVideoCapture6Events_OnMouseX2UpEvent
+    {
+        public int x;
+        public int y;
+        public bool ctrl;
+        public bool shift;
+        public bool alt;
+        public ISymeTixVideoCapture6Events_OnMouseX2UpEvent(int x, int y, bool ctrl, bool shift, bool alt)
+        {
+            this.x = x;
+            this.y = y;
+            this.ctrl = ctrl;
+            this.shift = shift;
+            this.alt = alt;
+        }
+    }
+
+    public class ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent
+    {
+        public bool signalPresent;
+        public int channel;
+        public int frequency;
+        public int progress;
+        public ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent(bool signalPresent, int channel, int frequency, int progress)
+        {
+            this.signalPresent = signalPresent;
+            this.channel = channel;
+            this.frequency = frequency;
+            this.progress = progress;
+        }
+    }
+    /// <summary>
+    /// Holds only a uint frame. It is the uint member of the S1H/S1I pair of VU meter events.
+    /// </summary>
+    public class ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent
+    {
+        public uint frame;
+        public ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent(uint frame)
+        {
+            this.frame = frame;
+        }
+    }
+}
