@@ -7,28 +7,6 @@ namespace AxVideoCapture6AX
 
     public partial class AxSymeTixVideoCapture6 : AxHost
     {
-        /// <summary>
-        /// These accessors only update the stored delegate list and never call into the control.
-        /// Subscribing therefore works even before the control exists and never throws
-        /// InvalidActiveXStateException.
-        /// </summary>
-        public event ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEventHandler OnAudioVUMeterValues
-        {
-            add
-            {
-                // Delegate.Combine treats a null list as empty, so the first handler becomes the
-                // whole list. Adding the same handler twice means it is invoked twice.
-                this.ap = (ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEventHandler)Delegate.Combine(this.ap, value);
-            }
-            remove
-            {
-                // Delegate.Remove takes out only the last matching occurrence and returns null
-                // once the last handler is gone. Removing a handler that was never added leaves
-                // the list unchanged.
-                this.ap = (ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEventHandler)Delegate.Remove(this.ap, value);
-            }
-        }
-
         public virtual bool UseRightToLeftReading()
         {
             // Every forwarding method checks ocx first. This turns a call made before the control

@@ -214,7 +214,7 @@ namespace AxVideoCapture6AX
         /// <summary>
         /// format and quality reach the control without range checks. The method returns nothing,
         /// so any failure the control reports back can only arrive as an exception or through
-        /// OnOnError.
+        /// OnError.
         /// </summary>
         public virtual void Frame_Save(string filename, VideoCapture6AX.SymeTixImageFormat format, int quality)
         {
@@ -223,7 +223,7 @@ namespace AxVideoCapture6AX
         }
         /// <summary>
         /// Connects the control's ISymeTixVideoCapture6Events connection point to a multicaster built
-        /// for this wrapper, so COM events can surface as the OnOn... events. Any exception is
+        /// for this wrapper, so COM events can surface as the On... events. Any exception is
         /// discarded. The method calls still work after that, but no event is delivered and nothing
         /// reports why.
         /// </summary>
@@ -281,624 +281,143 @@ namespace AxVideoCapture6AX
         /// </summary>
         internal void RaiseOnOnChangedFrame(object sender, ISymeTixVideoCapture6Events_OnChangedFrameEvent e)
         {
-            if (OnOnChangedFrame != null) OnOnChangedFrame(sender, e);
+            if (OnChangedFrame != null) OnChangedFrame(sender, e);
         }
         internal void RaiseOnOnChangedFrameI(object sender, ISymeTixVideoCapture6Events_OnChangedFrameIEvent e)
         {
-            if (OnOnChangedFrameI != null) OnOnChangedFrameI(sender, e);
+            if (OnChangedFrameI != null) OnChangedFrameI(sender, e);
         }
         internal void RaiseOnOnDVDeviceEvent(object sender, ISymeTixVideoCapture6Events_OnDVDeviceEventEvent e)
         {
-            if (OnOnDVDeviceEvent != null) OnOnDVDeviceEvent(sender, e);
+            if (OnDVDeviceEvent != null) OnDVDeviceEvent(sender, e);
         }
         internal void RaiseOnOnError(object sender, ISymeTixVideoCapture6Events_OnErrorEvent e)
         {
-            if (OnOnError != null) OnOnError(sender, e);
+            if (OnError != null) OnError(sender, e);
         }
         internal void RaiseOnOnVideoFrameH(object sender, ISymeTixVideoCapture6Events_OnVideoFrameHEvent e)
         {
-            if (OnOnVideoFrameH != null) OnOnVideoFrameH(sender, e);
+            if (OnVideoFrameH != null) OnVideoFrameH(sender, e);
         }
         internal void RaiseOnOnVideoFrameI(object sender, ISymeTixVideoCapture6Events_OnVideoFrameIEvent e)
         {
-            if (OnOnVideoFrameI != null) OnOnVideoFrameI(sender, e);
+            if (OnVideoFrameI != null) OnVideoFrameI(sender, e);
         }
         internal void RaiseOnOnKeyDown(object sender, ISymeTixVideoCapture6Events_OnKeyDownEvent e)
         {
-            if (OnOnKeyDown != null) OnOnKeyDown(sender, e);
+            if (OnKeyDown != null) OnKeyDown(sender, e);
         }
         internal void RaiseOnOnKeyUp(object sender, ISymeTixVideoCapture6Events_OnKeyUpEvent e)
         {
-            if (OnOnKeyUp != null) OnOnKeyUp(sender, e);
+            if (OnKeyUp != null) OnKeyUp(sender, e);
         }
         internal void RaiseOnOnMotion(object sender, ISymeTixVideoCapture6Events_OnMotionEvent e)
         {
-            if (OnOnMotion != null) OnOnMotion(sender, e);
+            if (OnMotion != null) OnMotion(sender, e);
         }
         internal void RaiseOnOnMouseLeftDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent e)
         {
-            if (OnOnMouseLeftDoubleClick != null) OnOnMouseLeftDoubleClick(sender, e);
+            if (OnMouseLeftDoubleClick != null) OnMouseLeftDoubleClick(sender, e);
         }
         internal void RaiseOnOnMouseLeftDown(object sender, ISymeTixVideoCapture6Events_OnMouseLeftDownEvent e)
         {
-            if (OnOnMouseLeftDown != null) OnOnMouseLeftDown(sender, e);
+            if (OnMouseLeftDown != null) OnMouseLeftDown(sender, e);
         }
         internal void RaiseOnOnMouseLeftUp(object sender, ISymeTixVideoCapture6Events_OnMouseLeftUpEvent e)
         {
-            if (OnOnMouseLeftUp != null) OnOnMouseLeftUp(sender, e);
+            if (OnMouseLeftUp != null) OnMouseLeftUp(sender, e);
         }
         internal void RaiseOnOnMouseMiddleDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent e)
         {
-            if (OnOnMouseMiddleDoubleClick != null) OnOnMouseMiddleDoubleClick(sender, e);
+            if (OnMouseMiddleDoubleClick != null) OnMouseMiddleDoubleClick(sender, e);
         }
         internal void RaiseOnOnMouseMiddleDown(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent e)
         {
-            if (OnOnMouseMiddleDown != null) OnOnMouseMiddleDown(sender, e);
+            if (OnMouseMiddleDown != null) OnMouseMiddleDown(sender, e);
         }
         internal void RaiseOnOnMouseMiddleUp(object sender, ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent e)
         {
-            if (OnOnMouseMiddleUp != null) OnOnMouseMiddleUp(sender, e);
+            if (OnMouseMiddleUp != null) OnMouseMiddleUp(sender, e);
         }
         internal void RaiseOnOnMouseRightDoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent e)
         {
-            if (OnOnMouseRightDoubleClick != null) OnOnMouseRightDoubleClick(sender, e);
+            if (OnMouseRightDoubleClick != null) OnMouseRightDoubleClick(sender, e);
         }
         internal void RaiseOnOnMouseRightDown(object sender, ISymeTixVideoCapture6Events_OnMouseRightDownEvent e)
         {
-            if (OnOnMouseRightDown != null) OnOnMouseRightDown(sender, e);
+            if (OnMouseRightDown != null) OnMouseRightDown(sender, e);
         }
         internal void RaiseOnOnMouseRightUp(object sender, ISymeTixVideoCapture6Events_OnMouseRightUpEvent e)
         {
-            if (OnOnMouseRightUp != null) OnOnMouseRightUp(sender, e);
+            if (OnMouseRightUp != null) OnMouseRightUp(sender, e);
         }
         internal void RaiseOnOnMouseWheelDown(object sender, ISymeTixVideoCapture6Events_OnMouseWheelDownEvent e)
         {
-            if (OnOnMouseWheelDown != null) OnOnMouseWheelDown(sender, e);
+            if (OnMouseWheelDown != null) OnMouseWheelDown(sender, e);
         }
         internal void RaiseOnOnMouseWheelUp(object sender, ISymeTixVideoCapture6Events_OnMouseWheelUpEvent e)
         {
-            if (OnOnMouseWheelUp != null) OnOnMouseWheelUp(sender, e);
+            if (OnMouseWheelUp != null) OnMouseWheelUp(sender, e);
         }
         internal void RaiseOnOnMouseX1DoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent e)
         {
-            if (OnOnMouseX1DoubleClick != null) OnOnMouseX1DoubleClick(sender, e);
+            if (OnMouseX1DoubleClick != null) OnMouseX1DoubleClick(sender, e);
         }
         internal void RaiseOnOnMouseX1Down(object sender, ISymeTixVideoCapture6Events_OnMouseX1DownEvent e)
         {
-            if (OnOnMouseX1Down != null) OnOnMouseX1Down(sender, e);
+            if (OnMouseX1Down != null) OnMouseX1Down(sender, e);
         }
         internal void RaiseOnOnMouseX1Up(object sender, ISymeTixVideoCapture6Events_OnMouseX1UpEvent e)
         {
-            if (OnOnMouseX1Up != null) OnOnMouseX1Up(sender, e);
+            if (OnMouseX1Up != null) OnMouseX1Up(sender, e);
         }
         internal void RaiseOnOnMouseX2DoubleClick(object sender, ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent e)
         {
-            if (OnOnMouseX2DoubleClick != null) OnOnMouseX2DoubleClick(sender, e);
+            if (OnMouseX2DoubleClick != null) OnMouseX2DoubleClick(sender, e);
         }
         internal void RaiseOnOnMouseX2Down(object sender, ISymeTixVideoCapture6Events_OnMouseX2DownEvent e)
         {
-            if (OnOnMouseX2Down != null) OnOnMouseX2Down(sender, e);
+            if (OnMouseX2Down != null) OnMouseX2Down(sender, e);
         }
         internal void RaiseOnOnMouseX2Up(object sender, ISymeTixVideoCapture6Events_OnMouseX2UpEvent e)
         {
-            if (OnOnMouseX2Up != null) OnOnMouseX2Up(sender, e);
+            if (OnMouseX2Up != null) OnMouseX2Up(sender, e);
         }
         /// <summary>
         /// OnStart and OnStop carry no data of their own and use plain EventArgs.
         /// </summary>
         internal void RaiseOnOnStart(object sender, EventArgs e)
         {
-            if (OnOnStart != null) OnOnStart(sender, e);
+            if (OnStart != null) OnStart(sender, e);
         }
         internal void RaiseOnOnStop(object sender, EventArgs e)
         {
-            if (OnOnStop != null) OnOnStop(sender, e);
+            if (OnStop != null) OnStop(sender, e);
         }
         internal void RaiseOnOnTVTunerTuneChannels(object sender, ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent e)
         {
-            if (OnOnTVTunerTuneChannels != null) OnOnTVTunerTuneChannels(sender, e);
+            if (OnTVTunerTuneChannels != null) OnTVTunerTuneChannels(sender, e);
         }
         internal void RaiseOnOnAudioVUMeterImageS1H(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent e)
         {
-            if (OnOnAudioVUMeterImageS1H != null) OnOnAudioVUMeterImageS1H(sender, e);
+            if (OnAudioVUMeterImageS1H != null) OnAudioVUMeterImageS1H(sender, e);
         }
         internal void RaiseOnOnAudioVUMeterImageS1I(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1IEvent e)
         {
-            if (OnOnAudioVUMeterImageS1I != null) OnOnAudioVUMeterImageS1I(sender, e);
+            if (OnAudioVUMeterImageS1I != null) OnAudioVUMeterImageS1I(sender, e);
         }
         internal void RaiseOnOnAudioVUMeterImageS2H(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2HEvent e)
         {
-            if (OnOnAudioVUMeterImageS2H != null) OnOnAudioVUMeterImageS2H(sender, e);
+            if (OnAudioVUMeterImageS2H != null) OnAudioVUMeterImageS2H(sender, e);
         }
         internal void RaiseOnOnAudioVUMeterImageS2I(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2IEvent e)
         {
-            if (OnOnAudioVUMeterImageS2I != null) OnOnAudioVUMeterImageS2I(sender, e);
+            if (OnAudioVUMeterImageS2I != null) OnAudioVUMeterImageS2I(sender, e);
         }
         internal void RaiseOnOnAudioVUMeterValues(object sender, ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEvent e)
         {
-            if (OnOnAudioVUMeterValues != null) OnOnAudioVUMeterValues(sender, e);
+            if (OnAudioVUMeterValues != null) OnAudioVUMeterValues(sender, e);
         }
     }
 
-    /// <summary>
-    /// All fields are public and writable. Every handler of one raise gets this same instance, so a
-    /// field changed by one handler is what later handlers see.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnChangedFrameEvent
-    {
-        public uint hDiff;
-        public uint hFrame;
-        public int diffTop;
-        public int diffLeft;
-        public int diffHeight;
-        public int diffWidth;
-        public int frameHeight;
-        public int frameWidth;
-        public double diffPercent;
-        public double changedPerc;
-        public ISymeTixVideoCapture6Events_OnChangedFrameEvent(uint hDiff, uint hFrame, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
-        {
-            this.hDiff = hDiff;
-            this.hFrame = hFrame;
-            this.diffTop = diffTop;
-            this.diffLeft = diffLeft;
-            this.diffHeight = diffHeight;
-            this.diffWidth = diffWidth;
-            this.frameHeight = frameHeight;
-            this.frameWidth = frameWidth;
-            this.diffPercent = diffPercent;
-            this.changedPerc = changedPerc;
-        }
-    }
-    /// <summary>
-    /// Carries the same fields as ISymeTixVideoCapture6Events_OnChangedFrameEvent, except that hFrame
-    /// and hDiff are int rather than uint.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnChangedFrameIEvent
-    {
-        public int hFrame;
-        public int hDiff;
-        public int diffTop;
-        public int diffLeft;
-        public int diffHeight;
-        public int diffWidth;
-        public int frameHeight;
-        public int frameWidth;
-        public double diffPercent;
-        public double changedPerc;
-        /// <summary>
-        /// hFrame comes before hDiff here, the reverse of the uint variant's constructor.
-        /// </summary>
-        public ISymeTixVideoCapture6Events_OnChangedFrameIEvent(int hFrame, int hDiff, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
-        {
-            this.hFrame = hFrame;
-            this.hDiff = hDiff;
-            this.diffTop = diffTop;
-            this.diffLeft = diffLeft;
-            this.diffHeight = diffHeight;
-            this.diffWidth = diffWidth;
-            this.frameHeight = frameHeight;
-            this.frameWidth = frameWidth;
-            this.diffPercent = diffPercent;
-            this.changedPerc = changedPerc;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnDVDeviceEventEvent
-    {
-        public int eventCode;
-        public ISymeTixVideoCapture6Events_OnDVDeviceEventEvent(int eventCode)
-        {
-            this.eventCode = eventCode;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnErrorEvent
-    {
-        public string errorText;
-        public ISymeTixVideoCapture6Events_OnErrorEvent(string errorText)
-        {
-            this.errorText = errorText;
-        }
-    }
-    /// <summary>
-    /// frame is uint here and int in ISymeTixVideoCapture6Events_OnVideoFrameIEvent. The two classes
-    /// are otherwise alike, and each value must stay in the type its event declares.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnVideoFrameHEvent
-    {
-        public uint frame;
-        public int startTime;
-        public int stopTime;
-        public ISymeTixVideoCapture6Events_OnVideoFrameHEvent(uint frame, int startTime, int stopTime)
-        {
-            this.frame = frame;
-            this.startTime = startTime;
-            this.stopTime = stopTime;
-        }
-    }
-    /// <summary>
-    /// int counterpart of ISymeTixVideoCapture6Events_OnVideoFrameHEvent. startTime and stopTime are
-    /// int in both.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnVideoFrameIEvent
-    {
-        public int frame;
-        public int startTime;
-        public int stopTime;
-        public ISymeTixVideoCapture6Events_OnVideoFrameIEvent(int frame, int startTime, int stopTime)
-        {
-            this.frame = frame;
-            this.startTime = startTime;
-            this.stopTime = stopTime;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnKeyDownEvent
-    {
-        /// <summary>
-        /// key is a short, as the control's event declares. It is not a Windows Forms Keys value.
-        /// </summary>
-        public short key;
-        public int pressedCount;
-        public ISymeTixVideoCapture6Events_OnKeyDownEvent(short key, int pressedCount)
-        {
-            this.key = key;
-            this.pressedCount = pressedCount;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnKeyUpEvent
-    {
-        public short key;
-        public int pressedCount;
-        public ISymeTixVideoCapture6Events_OnKeyUpEvent(short key, int pressedCount)
-        {
-            this.key = key;
-            this.pressedCount = pressedCount;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMotionEvent
-    {
-        public int level;
-        /// <summary>
-        /// matrix arrives as the string the control sends and is stored without parsing.
-        /// </summary>
-        public string matrix;
-        public ISymeTixVideoCapture6Events_OnMotionEvent(int level, string matrix)
-        {
-            this.level = level;
-            this.matrix = matrix;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseLeftDownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseLeftDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseLeftUpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseLeftUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseMiddleDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseMiddleUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseRightDownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseRightDownEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseRightUpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseRightUpEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    /// <summary>
-    /// Unlike the other mouse event classes, which carry only position and modifier keys, the wheel
-    /// events also carry the state of all five mouse buttons and an int value.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnMouseWheelDownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public bool mouseLeft;
-        public bool mouseRight;
-        public bool mouseMiddle;
-        public bool mouseX1;
-        public bool mouseX2;
-        public int value;
-        /// <summary>
-        /// Eleven positional parameters, several of them bool in a row. A swapped argument still
-        /// compiles, so order must match the field list exactly.
-        /// </summary>
-        public ISymeTixVideoCapture6Events_OnMouseWheelDownEvent(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-            this.mouseLeft = mouseLeft;
-            this.mouseRight = mouseRight;
-            this.mouseMiddle = mouseMiddle;
-            this.mouseX1 = mouseX1;
-            this.mouseX2 = mouseX2;
-            this.value = value;
-        }
-    }
-    /// <summary>
-    /// Same shape as ISymeTixVideoCapture6Events_OnMouseWheelDownEvent. The two are separate types, so
-    /// a handler for one cannot be attached to the other.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnMouseWheelUpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public bool mouseLeft;
-        public bool mouseRight;
-        public bool mouseMiddle;
-        public bool mouseX1;
-        public bool mouseX2;
-        public int value;
-        public ISymeTixVideoCapture6Events_OnMouseWheelUpEvent(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-            this.mouseLeft = mouseLeft;
-            this.mouseRight = mouseRight;
-            this.mouseMiddle = mouseMiddle;
-            this.mouseX1 = mouseX1;
-            this.mouseX2 = mouseX2;
-            this.value = value;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX1DownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX1DownEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX1UpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX1UpEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX2DownEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX2DownEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-    public class ISymeTixVideoCapture6Events_OnMouseX2UpEvent
-    {
-        public int x;
-        public int y;
-        public bool ctrl;
-        public bool shift;
-        public bool alt;
-        public ISymeTixVideoCapture6Events_OnMouseX2UpEvent(int x, int y, bool ctrl, bool shift, bool alt)
-        {
-            this.x = x;
-            this.y = y;
-            this.ctrl = ctrl;
-            this.shift = shift;
-            this.alt = alt;
-        }
-    }
-
-    public class ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent
-    {
-        public bool signalPresent;
-        public int channel;
-        public int frequency;
-        public int progress;
-        public ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent(bool signalPresent, int channel, int frequency, int progress)
-        {
-            this.signalPresent = signalPresent;
-            this.channel = channel;
-            this.frequency = frequency;
-            this.progress = progress;
-        }
-    }
-    /// <summary>
-    /// Holds only a uint frame. It is the uint member of the S1H/S1I pair of VU meter events.
-    /// </summary>
-    public class ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent
-    {
-        public uint frame;
-        public ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEvent(uint frame)
-        {
-            this.frame = frame;
-        }
-    }
 }

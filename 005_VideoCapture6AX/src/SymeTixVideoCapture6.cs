@@ -223,7 +223,7 @@ namespace VideoCapture6AX {
       // The field is copied to a local before the null check. A handler removed on another thread
       // between the check and the call then cannot cause a null invocation. The same pattern is
       // used in every method below and should be kept.
-      OnChangedFrameEventHandler onChangedFrameDelegate = this.m_OnChangedFrameDelegate;
+      ISymeTixVideoCapture6Events_OnChangedFrameEventHandler onChangedFrameDelegate = this.m_OnChangedFrameDelegate;
       if (onChangedFrameDelegate != null)
       {
         onChangedFrameDelegate(hDiff, hFrame, diffTop, diffLeft, diffHeight, diffWidth, frameHeight, frameWidth, diffPercent, changedPerc);
@@ -236,7 +236,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnChangedFrameI(int hFrame, int hDiff, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
     {
-      OnChangedFrameIEventHandler onChangedFrameIDelegate = this.m_OnChangedFrameIDelegate;
+      ISymeTixVideoCapture6Events_OnChangedFrameIEventHandler onChangedFrameIDelegate = this.m_OnChangedFrameIDelegate;
       if (onChangedFrameIDelegate != null)
       {
         onChangedFrameIDelegate(hFrame, hDiff, diffTop, diffLeft, diffHeight, diffWidth, frameHeight, frameWidth, diffPercent, changedPerc);
@@ -245,7 +245,7 @@ namespace VideoCapture6AX {
 
     public void OnDVDeviceEvent(int eventCode)
     {
-      OnDVDeviceEventEventHandler onDVDeviceEventDelegate = this.m_OnDVDeviceEventDelegate;
+      ISymeTixVideoCapture6Events_OnDVDeviceEventEventHandler onDVDeviceEventDelegate = this.m_OnDVDeviceEventDelegate;
       if (onDVDeviceEventDelegate != null)
       {
         onDVDeviceEventDelegate(eventCode);
@@ -258,7 +258,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnError(string errorText)
     {
-      OnErrorEventHandler onErrorDelegate = this.m_OnErrorDelegate;
+      ISymeTixVideoCapture6Events_OnErrorEventHandler onErrorDelegate = this.m_OnErrorDelegate;
       if (onErrorDelegate != null)
       {
         onErrorDelegate(errorText);
@@ -270,7 +270,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnVideoFrameH(uint frame, int startTime, int stopTime)
     {
-      OnVideoFrameHEventHandler onVideoFrameHDelegate = this.m_OnVideoFrameHDelegate;
+      ISymeTixVideoCapture6Events_OnVideoFrameHEventHandler onVideoFrameHDelegate = this.m_OnVideoFrameHDelegate;
       if (onVideoFrameHDelegate != null)
       {
         onVideoFrameHDelegate(frame, startTime, stopTime);
@@ -279,7 +279,7 @@ namespace VideoCapture6AX {
 
     public void OnVideoFrameI(int frame, int startTime, int stopTime)
     {
-      OnVideoFrameIEventHandler onVideoFrameIDelegate = this.m_OnVideoFrameIDelegate;
+      ISymeTixVideoCapture6Events_OnVideoFrameIEventHandler onVideoFrameIDelegate = this.m_OnVideoFrameIDelegate;
       if (onVideoFrameIDelegate != null)
       {
         onVideoFrameIDelegate(frame, startTime, stopTime);
@@ -292,7 +292,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnKeyDown(short key, int pressedCount)
     {
-      OnKeyDownEventHandler onKeyDownDelegate = this.m_OnKeyDownDelegate;
+      ISymeTixVideoCapture6Events_OnKeyDownEventHandler onKeyDownDelegate = this.m_OnKeyDownDelegate;
       if (onKeyDownDelegate != null)
       {
         onKeyDownDelegate(key, pressedCount);
@@ -301,7 +301,7 @@ namespace VideoCapture6AX {
 
     public void OnKeyUp(short key, int pressedCount)
     {
-      OnKeyUpEventHandler onKeyUpDelegate = this.m_OnKeyUpDelegate;
+      ISymeTixVideoCapture6Events_OnKeyUpEventHandler onKeyUpDelegate = this.m_OnKeyUpDelegate;
       if (onKeyUpDelegate != null)
       {
         onKeyUpDelegate(key, pressedCount);
@@ -314,7 +314,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnMotion(int level, string matrix)
     {
-      OnMotionEventHandler onMotionDelegate = this.m_OnMotionDelegate;
+      ISymeTixVideoCapture6Events_OnMotionEventHandler onMotionDelegate = this.m_OnMotionDelegate;
       if (onMotionDelegate != null)
       {
         onMotionDelegate(level, matrix);
@@ -323,7 +323,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseLeftDoubleClick(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseLeftDoubleClickEventHandler onMouseLeftDoubleClickDelegate = this.m_OnMouseLeftDoubleClickDelegate;
+      ISymeTixVideoCapture6Events_OnMouseLeftDoubleClickEventHandler onMouseLeftDoubleClickDelegate = this.m_OnMouseLeftDoubleClickDelegate;
       if (onMouseLeftDoubleClickDelegate != null)
       {
         onMouseLeftDoubleClickDelegate(x, y, ctrl, shift, alt);
@@ -332,7 +332,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseLeftDown(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseLeftDownEventHandler onMouseLeftDownDelegate = this.m_OnMouseLeftDownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseLeftDownEventHandler onMouseLeftDownDelegate = this.m_OnMouseLeftDownDelegate;
       if (onMouseLeftDownDelegate != null)
       {
         onMouseLeftDownDelegate(x, y, ctrl, shift, alt);
@@ -341,7 +341,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseLeftUp(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseLeftUpEventHandler onMouseLeftUpDelegate = this.m_OnMouseLeftUpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseLeftUpEventHandler onMouseLeftUpDelegate = this.m_OnMouseLeftUpDelegate;
       if (onMouseLeftUpDelegate != null)
       {
         onMouseLeftUpDelegate(x, y, ctrl, shift, alt);
@@ -350,7 +350,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseMiddleDoubleClick(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseMiddleDoubleClickEventHandler onMouseMiddleDoubleClickDelegate = this.m_OnMouseMiddleDoubleClickDelegate;
+      ISymeTixVideoCapture6Events_OnMouseMiddleDoubleClickEventHandler onMouseMiddleDoubleClickDelegate = this.m_OnMouseMiddleDoubleClickDelegate;
       if (onMouseMiddleDoubleClickDelegate != null)
       {
         onMouseMiddleDoubleClickDelegate(x, y, ctrl, shift, alt);
@@ -359,7 +359,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseMiddleDown(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseMiddleDownEventHandler onMouseMiddleDownDelegate = this.m_OnMouseMiddleDownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseMiddleDownEventHandler onMouseMiddleDownDelegate = this.m_OnMouseMiddleDownDelegate;
       if (onMouseMiddleDownDelegate != null)
       {
         onMouseMiddleDownDelegate(x, y, ctrl, shift, alt);
@@ -368,7 +368,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseMiddleUp(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseMiddleUpEventHandler onMouseMiddleUpDelegate = this.m_OnMouseMiddleUpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseMiddleUpEventHandler onMouseMiddleUpDelegate = this.m_OnMouseMiddleUpDelegate;
       if (onMouseMiddleUpDelegate != null)
       {
         onMouseMiddleUpDelegate(x, y, ctrl, shift, alt);
@@ -377,7 +377,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseRightDoubleClick(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseRightDoubleClickEventHandler onMouseRightDoubleClickDelegate = this.m_OnMouseRightDoubleClickDelegate;
+      ISymeTixVideoCapture6Events_OnMouseRightDoubleClickEventHandler onMouseRightDoubleClickDelegate = this.m_OnMouseRightDoubleClickDelegate;
       if (onMouseRightDoubleClickDelegate != null)
       {
         onMouseRightDoubleClickDelegate(x, y, ctrl, shift, alt);
@@ -386,7 +386,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseRightDown(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseRightDownEventHandler onMouseRightDownDelegate = this.m_OnMouseRightDownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseRightDownEventHandler onMouseRightDownDelegate = this.m_OnMouseRightDownDelegate;
       if (onMouseRightDownDelegate != null)
       {
         onMouseRightDownDelegate(x, y, ctrl, shift, alt);
@@ -395,7 +395,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseRightUp(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseRightUpEventHandler onMouseRightUpDelegate = this.m_OnMouseRightUpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseRightUpEventHandler onMouseRightUpDelegate = this.m_OnMouseRightUpDelegate;
       if (onMouseRightUpDelegate != null)
       {
         onMouseRightUpDelegate(x, y, ctrl, shift, alt);
@@ -408,7 +408,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnMouseWheelDown(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
     {
-      OnMouseWheelDownEventHandler onMouseWheelDownDelegate = this.m_OnMouseWheelDownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseWheelDownEventHandler onMouseWheelDownDelegate = this.m_OnMouseWheelDownDelegate;
       if (onMouseWheelDownDelegate != null)
       {
         onMouseWheelDownDelegate(x, y, ctrl, shift, alt, mouseLeft, mouseRight, mouseMiddle, mouseX1, mouseX2, value);
@@ -421,7 +421,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnMouseWheelUp(int x, int y, bool ctrl, bool shift, bool alt, bool mouseLeft, bool mouseRight, bool mouseMiddle, bool mouseX1, bool mouseX2, int value)
     {
-      OnMouseWheelUpEventHandler onMouseWheelUpDelegate = this.m_OnMouseWheelUpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseWheelUpEventHandler onMouseWheelUpDelegate = this.m_OnMouseWheelUpDelegate;
       if (onMouseWheelUpDelegate != null)
       {
         onMouseWheelUpDelegate(x, y, ctrl, shift, alt, mouseLeft, mouseRight, mouseMiddle, mouseX1, mouseX2, value);
@@ -430,7 +430,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX1DoubleClick(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX1DoubleClickEventHandler onMouseX1DoubleClickDelegate = this.m_OnMouseX1DoubleClickDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX1DoubleClickEventHandler onMouseX1DoubleClickDelegate = this.m_OnMouseX1DoubleClickDelegate;
       if (onMouseX1DoubleClickDelegate != null)
       {
         onMouseX1DoubleClickDelegate(x, y, ctrl, shift, alt);
@@ -439,7 +439,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX1Down(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX1DownEventHandler onMouseX1DownDelegate = this.m_OnMouseX1DownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX1DownEventHandler onMouseX1DownDelegate = this.m_OnMouseX1DownDelegate;
       if (onMouseX1DownDelegate != null)
       {
         onMouseX1DownDelegate(x, y, ctrl, shift, alt);
@@ -448,7 +448,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX1Up(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX1UpEventHandler onMouseX1UpDelegate = this.m_OnMouseX1UpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX1UpEventHandler onMouseX1UpDelegate = this.m_OnMouseX1UpDelegate;
       if (onMouseX1UpDelegate != null)
       {
         onMouseX1UpDelegate(x, y, ctrl, shift, alt);
@@ -457,7 +457,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX2DoubleClick(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX2DoubleClickEventHandler onMouseX2DoubleClickDelegate = this.m_OnMouseX2DoubleClickDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX2DoubleClickEventHandler onMouseX2DoubleClickDelegate = this.m_OnMouseX2DoubleClickDelegate;
       if (onMouseX2DoubleClickDelegate != null)
       {
         onMouseX2DoubleClickDelegate(x, y, ctrl, shift, alt);
@@ -466,7 +466,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX2Down(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX2DownEventHandler onMouseX2DownDelegate = this.m_OnMouseX2DownDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX2DownEventHandler onMouseX2DownDelegate = this.m_OnMouseX2DownDelegate;
       if (onMouseX2DownDelegate != null)
       {
         onMouseX2DownDelegate(x, y, ctrl, shift, alt);
@@ -475,7 +475,7 @@ namespace VideoCapture6AX {
 
     public void OnMouseX2Up(int x, int y, bool ctrl, bool shift, bool alt)
     {
-      OnMouseX2UpEventHandler onMouseX2UpDelegate = this.m_OnMouseX2UpDelegate;
+      ISymeTixVideoCapture6Events_OnMouseX2UpEventHandler onMouseX2UpDelegate = this.m_OnMouseX2UpDelegate;
       if (onMouseX2UpDelegate != null)
       {
         onMouseX2UpDelegate(x, y, ctrl, shift, alt);
@@ -487,7 +487,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnStart()
     {
-      OnStartEventHandler onStartDelegate = this.m_OnStartDelegate;
+      ISymeTixVideoCapture6Events_OnStartEventHandler onStartDelegate = this.m_OnStartDelegate;
       if (onStartDelegate != null)
       {
         onStartDelegate();
@@ -499,7 +499,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnStop()
     {
-      OnStopEventHandler onStopDelegate = this.m_OnStopDelegate;
+      ISymeTixVideoCapture6Events_OnStopEventHandler onStopDelegate = this.m_OnStopDelegate;
       if (onStopDelegate != null)
       {
         onStopDelegate();
@@ -511,7 +511,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnTVTunerTuneChannels(bool signalPresent, int channel, int frequency, int progress)
     {
-      OnTVTunerTuneChannelsEventHandler onTVTunerTuneChannelsDelegate = this.m_OnTVTunerTuneChannelsDelegate;
+      ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEventHandler onTVTunerTuneChannelsDelegate = this.m_OnTVTunerTuneChannelsDelegate;
       if (onTVTunerTuneChannelsDelegate != null)
       {
         onTVTunerTuneChannelsDelegate(signalPresent, channel, frequency, progress);
@@ -520,7 +520,7 @@ namespace VideoCapture6AX {
 
     public void OnAudioVUMeterImageS1H(uint frame)
     {
-      OnAudioVUMeterImageS1HEventHandler onAudioVUMeterImageS1HDelegate = this.m_OnAudioVUMeterImageS1HDelegate;
+      ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1HEventHandler onAudioVUMeterImageS1HDelegate = this.m_OnAudioVUMeterImageS1HDelegate;
       if (onAudioVUMeterImageS1HDelegate != null)
       {
         onAudioVUMeterImageS1HDelegate(frame);
@@ -529,7 +529,7 @@ namespace VideoCapture6AX {
 
     public void OnAudioVUMeterImageS1I(int frame)
     {
-      OnAudioVUMeterImageS1IEventHandler onAudioVUMeterImageS1IDelegate = this.m_OnAudioVUMeterImageS1IDelegate;
+      ISymeTixVideoCapture6Events_OnAudioVUMeterImageS1IEventHandler onAudioVUMeterImageS1IDelegate = this.m_OnAudioVUMeterImageS1IDelegate;
       if (onAudioVUMeterImageS1IDelegate != null)
       {
         onAudioVUMeterImageS1IDelegate(frame);
@@ -538,7 +538,7 @@ namespace VideoCapture6AX {
 
     public void OnAudioVUMeterImageS2H(uint frame)
     {
-      OnAudioVUMeterImageS2HEventHandler onAudioVUMeterImageS2HDelegate = this.m_OnAudioVUMeterImageS2HDelegate;
+      ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2HEventHandler onAudioVUMeterImageS2HDelegate = this.m_OnAudioVUMeterImageS2HDelegate;
       if (onAudioVUMeterImageS2HDelegate != null)
       {
         onAudioVUMeterImageS2HDelegate(frame);
@@ -547,7 +547,7 @@ namespace VideoCapture6AX {
 
     public void OnAudioVUMeterImageS2I(int frame)
     {
-      OnAudioVUMeterImageS2IEventHandler onAudioVUMeterImageS2IDelegate = this.m_OnAudioVUMeterImageS2IDelegate;
+      ISymeTixVideoCapture6Events_OnAudioVUMeterImageS2IEventHandler onAudioVUMeterImageS2IDelegate = this.m_OnAudioVUMeterImageS2IDelegate;
       if (onAudioVUMeterImageS2IDelegate != null)
       {
         onAudioVUMeterImageS2IDelegate(frame);
@@ -559,7 +559,7 @@ namespace VideoCapture6AX {
     /// </summary>
     public void OnAudioVUMeterValues(string values)
     {
-      OnAudioVUMeterValuesEventHandler onAudioVUMeterValuesDelegate = this.m_OnAudioVUMeterValuesDelegate;
+      ISymeTixVideoCapture6Events_OnAudioVUMeterValuesEventHandler onAudioVUMeterValuesDelegate = this.m_OnAudioVUMeterValuesDelegate;
       if (onAudioVUMeterValuesDelegate != null)
       {
         onAudioVUMeterValuesDelegate(values);
