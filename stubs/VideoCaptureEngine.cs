@@ -2,7 +2,7 @@
 // exist on this machine. It answers ISymeTixVideoCapture6 generically through a RealProxy: a
 // property set is stored and a get returns it (the type's default when unset); a method
 // X_Set...(keys, value) is read back by X_Get...(keys); each call is written to standard output
-// as one line. X_GetCount/X_GetItem lists come from VideoCaptureEngine.txt beside this file.
+// as one line. X_GetCount/X_GetItem (X_GetName) lists come from VideoCaptureEngine.txt here.
 // Start/Stop/Pause/Resume set Status and fire OnStart/OnStop through its connection point;
 // Start in a device mode whose Video_CaptureDevice is not listed fires OnError instead.
 // Frame_Save writes a blank image, TVTuner_TuneChannels_Start reports the listed channels,
@@ -132,7 +132,7 @@ namespace AxVideoCapture6AX
             {
                 return ListFor(name.Substring(0, name.Length - 9), args, args.Length).Count;
             }
-            if (name.EndsWith("_GetItem"))
+            if (name.EndsWith("_GetItem") || name.EndsWith("_GetName"))
             {
                 List<string> list = ListFor(name.Substring(0, name.Length - 8), args, args.Length - 1);
                 int index = (int)args[args.Length - 1];
@@ -142,8 +142,8 @@ namespace AxVideoCapture6AX
             if (set >= 0 && args.Length > 0)
             {
                 values[Key(name.Substring(0, set) + "_Get" + name.Substring(set + 4), args, args.Length - 1)] = args[args.Length - 1];
-                return null;
             }
+            object stored;
             if (method.ReturnType == typeof(void))
             {
                 return null;
@@ -152,7 +152,6 @@ namespace AxVideoCapture6AX
             {
                 return true;
             }
-            object stored;
             return values.TryGetValue(Key(name, args, args.Length), out stored) ? stored : Default(method.ReturnType);
         }
 

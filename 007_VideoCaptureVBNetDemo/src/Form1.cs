@@ -22,11 +22,11 @@ namespace VideoCapture_VBNet_Demo
 
 			// "Main source" is inserted at the head only when other PIP devices exist and it is
 			// not already listed, so repeated starts never duplicate it.
-			if (this.cbPIPDevices.Items.Count > 0)
+			if (this.cbPIPDevice.Items.Count > 0)
 			{
-				if (this.cbPIPDevices.Items.IndexOf("Main source") == -1)
+				if (this.cbPIPDevice.Items.IndexOf("Main source") == -1)
 				{
-					this.cbPIPDevices.Items.Insert(0, "Main source");
+					this.cbPIPDevice.Items.Insert(0, "Main source");
 				}
 			}
 
