@@ -372,7 +372,6 @@ namespace VideoCapture_CSharp_Demo
          this.edTextLogoLeft = new TextBox();
          this.label106 = new Label();
          this.edTextLogoTop = new TextBox();
-         this.btTextLogoFont = new Button();
          this.cbTextLogoTranspBG = new CheckBox();
          this.label107 = new Label();
          this.pnTextLogoBGColor = new Panel();
@@ -2111,7 +2110,6 @@ namespace VideoCapture_CSharp_Demo
             this.edTextLogoLeft,
             this.label106,
             this.edTextLogoTop,
-            this.btTextLogoFont,
             this.cbTextLogoTranspBG,
             this.label107,
             this.pnTextLogoBGColor,
@@ -2154,11 +2152,6 @@ namespace VideoCapture_CSharp_Demo
          this.edTextLogoTop.Location = new Point(128, 101);
          this.edTextLogoTop.Name = "edTextLogoTop";
          this.edTextLogoTop.Text = "10";
-         this.btTextLogoFont.Location = new Point(8, 128);
-         this.btTextLogoFont.Name = "btTextLogoFont";
-         this.btTextLogoFont.Size = new Size(312, 23);
-         this.btTextLogoFont.Text = "Font...";
-         this.btTextLogoFont.Click += new System.EventHandler(this.btTextLogoFont_Click);
          this.cbTextLogoTranspBG.AutoSize = true;
          this.cbTextLogoTranspBG.Checked = true;
          this.cbTextLogoTranspBG.Location = new Point(8, 155);
@@ -3487,7 +3480,6 @@ namespace VideoCapture_CSharp_Demo
       private TextBox edTextLogoLeft;
       private Label label106;
       private TextBox edTextLogoTop;
-      private Button btTextLogoFont;
       private CheckBox cbTextLogoTranspBG;
       private Label label107;
       private Panel pnTextLogoBGColor;

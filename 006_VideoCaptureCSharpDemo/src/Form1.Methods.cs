@@ -263,11 +263,6 @@ namespace VideoCapture_CSharp_Demo
          VideoCapture1.Audio_Effects_EchoDelay(5, tbAudDelayGain.Value, tbAudDelay.Value, cbAudEchoHighPass.Checked, cbAudKillMain.Checked, Convert.ToInt32(edAudNumEchos.Text));
       }
 
-      private void btTextLogoFont_Click(object sender, System.EventArgs e)
-      {
-         fontDialog1.ShowDialog();
-      }
-
       /// <summary>
       /// Sends the text logo page as effect 17; Update comes last and shows the logo when cbTextLogo
       /// is checked. The text logo combos hold their enums' values in item order.
