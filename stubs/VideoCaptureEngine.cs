@@ -245,7 +245,10 @@ namespace AxVideoCapture6AX
                 {
                     graphics.Clear(Color.Black);
                 }
-                frame.Save(filename, imageFormat);
+                using (FileStream file = File.Create(filename))
+                {
+                    frame.Save(file, imageFormat);
+                }
             }
         }
 

@@ -1,4 +1,6 @@
 using System;
+using System.IO;
+using System.Reflection;
 using System.Windows.Forms;
 using AxVideoCapture6AX;
 using Xunit;
@@ -75,6 +77,72 @@ namespace VideoCapture.Tests
         public void Pick(string name, int index)
         {
             Find<ComboBox>(name).SelectedIndex = index;
+        }
+
+        public void Scroll(string name, int value)
+        {
+            TrackBar bar = Show<TrackBar>(name);
+            bar.Value = value;
+            Raise(bar, "OnScroll");
+        }
+
+        public void ClickOn(string name)
+        {
+            Raise(Show<Control>(name), "OnClick");
+        }
+
+        public T Field<T>(string name)
+        {
+            return (T)Form.GetType().GetField(name, BindingFlags.Instance | BindingFlags.NonPublic).GetValue(Form);
+        }
+
+        /// <summary>
+        /// Answers the next modal dialog the form opens, as a person would: does what they do in it,
+        /// then closes it with OK or Cancel.
+        /// </summary>
+        public void AnswerNextDialog(DialogResult result, Action whileOpen)
+        {
+            Timer timer = new Timer { Interval = 50 };
+            timer.Tick += (sender, e) =>
+            {
+                if (Form.IsDisposed)
+                {
+                    timer.Dispose();
+                    return;
+                }
+                foreach (Form open in Application.OpenForms)
+                {
+                    if (open != Form && open.Modal)
+                    {
+                        timer.Dispose();
+                        whileOpen();
+                        open.DialogResult = result;
+                        return;
+                    }
+                }
+            };
+            timer.Start();
+        }
+
+        public string CallsDuring(Action action)
+        {
+            TextWriter console = Console.Out;
+            StringWriter calls = new StringWriter();
+            Console.SetOut(calls);
+            try
+            {
+                action();
+            }
+            finally
+            {
+                Console.SetOut(console);
+            }
+            return calls.ToString();
+        }
+
+        private static void Raise(Control control, string onEvent)
+        {
+            control.GetType().GetMethod(onEvent, BindingFlags.Instance | BindingFlags.NonPublic, null, new[] { typeof(EventArgs) }, null).Invoke(control, new object[] { EventArgs.Empty });
         }
 
         public void Dispose()
