@@ -1,5 +1,3 @@
-using System;
-using System.IO;
 using VideoCapture6AX;
 using Xunit;
 
@@ -10,22 +8,6 @@ namespace VideoCapture.Tests
 {
     public class CSharpDemoTests
     {
-        private static string StartCapturing(FormDriver demo)
-        {
-            TextWriter console = Console.Out;
-            StringWriter calls = new StringWriter();
-            Console.SetOut(calls);
-            try
-            {
-                demo.Click("btStart");
-            }
-            finally
-            {
-                Console.SetOut(console);
-            }
-            return calls.ToString();
-        }
-
         [Fact]
         public void StartAppliesDeviceCaptureOutputAndEffects()
         {
@@ -40,7 +22,7 @@ namespace VideoCapture.Tests
                 demo.Check("cbNetworkStreaming");
                 demo.Type("edNetworkPort", "8088");
 
-                string calls = StartCapturing(demo);
+                string calls = demo.CallsDuring(() => demo.Click("btStart"));
 
                 Assert.Equal(SymeTixMode.vfmPreviewAndCapture, demo.VideoCapture.Mode);
                 Assert.Equal("USB Video Device", demo.VideoCapture.Video_CaptureDevice);
@@ -68,7 +50,7 @@ namespace VideoCapture.Tests
                 demo.Pick("cbFFOutputFormat", 3);
                 demo.Pick("cbFFAspectRatio", 3);
 
-                StartCapturing(demo);
+                demo.Click("btStart");
 
                 Assert.Equal(SymeTixMode.vfmScreenPreviewAndCapture, demo.VideoCapture.Mode);
                 Assert.False(demo.VideoCapture.Screen_Capture_FullScreen);
