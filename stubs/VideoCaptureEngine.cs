@@ -97,7 +97,8 @@ namespace AxVideoCapture6AX
                 case "Start":
                     SymeTixMode mode = (SymeTixMode)Get("Mode", typeof(SymeTixMode));
                     string device = (string)Get("Video_CaptureDevice", typeof(string));
-                    if ((mode == SymeTixMode.vfmVideoPreview || mode == SymeTixMode.vfmVideoCapture) && !List("Video_CaptureDevices").Contains(device))
+                    bool deviceMode = mode == SymeTixMode.vfmVideoPreview || mode == SymeTixMode.vfmVideoCapture || mode == SymeTixMode.vfmLivePreview || mode == SymeTixMode.vfmCaptureOnly;
+                    if (deviceMode && !List("Video_CaptureDevices").Contains(device))
                     {
                         Fire(sink => sink.OnError("Video capture device not found: " + device));
                         return null;

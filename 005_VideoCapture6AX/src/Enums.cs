@@ -1,6 +1,6 @@
 namespace VideoCapture6AX {
   /// <summary>
-  /// One member per kind of effect Audio_Effects_Add can switch on: the six the demo offers.
+  /// One member per kind of effect Audio_Effects_Add can switch on.
   /// </summary>
   public enum SymeTixAudioEffectType {
     vfaetAmplify = 0,
@@ -11,28 +11,19 @@ namespace VideoCapture6AX {
     vfaetEchoDelay = 5
   }
 
-  /// <summary>
-  /// Slots follow the chroma key radios: green, blue, then the fallback when neither is checked,
-  /// which the C# demo calls vfcUserDefined and the VB.NET demo ckWhite.
-  /// </summary>
   public enum SymeTixChromaColor {
     ckGreen = 0, vfcGreen = ckGreen,
     ckBlue = 1, vfcBlue = ckBlue,
-    ckWhite = 2, vfcUserDefined = ckWhite
+    ckWhite = 2,
+    vfcUserDefined = 3
   }
 
   public enum SymeTixDeviceType {
-    vfdtUnknown = 0,
-    vfdtWebcam = 1,
-    vfdtTVTuner = 2,
-    vfdtDV = 3
   }
 
   /// <summary>
-  /// Slots are the effects the demos add under ids 11 to 16: lightness, saturation, contrast,
-  /// darkness, greyscale, invert. Names follow the slot, not the word: the C# demo's etBrightness
-  /// is lightness (id 11) and its etGamma darkness (id 14), while the VB.NET demo's vfetBrightness
-  /// is darkness (id 14) and vfetMapLuminanceRange lightness (id 11).
+  /// The effects Video_Effect_Ex adds: lightness, saturation, contrast, darkness, greyscale and
+  /// invert. The other names of an effect are aliases of it.
   /// </summary>
   public enum SymeTixEffectType {
     eftLightness = 0, etBrightness = eftLightness, vfetMapLuminanceRange = eftLightness,
@@ -43,9 +34,6 @@ namespace VideoCapture6AX {
     eftInvert = 5, etInvert = eftInvert, VFEffect_Inversion = eftInvert
   }
 
-  /// <summary>
-  /// Values follow the items of cbImageType.
-  /// </summary>
   public enum SymeTixImageFormat {
     VFImage_BMPFormat = 0,
     VFImage_JPEGFormat = 1,
@@ -55,16 +43,8 @@ namespace VideoCapture6AX {
   }
 
   public enum SymeTixInterleaving {
-    vfiNone = 0,
-    vfiCapture = 1,
-    vfiFull = 2,
-    vfiNoneBuffered = 3
   }
 
-  /// <summary>
-  /// Slots follow the LAME channel radios: standard stereo, joint stereo, dual channels, and mono
-  /// as the fallback.
-  /// </summary>
   public enum SymeTixLameChannelsMode {
     MODE_STEREO = 0, cmStandardStereo = MODE_STEREO,
     MODE_JOINT_STEREO = 1, cmJointStereo = MODE_JOINT_STEREO,
@@ -72,64 +52,61 @@ namespace VideoCapture6AX {
     MODE_MONO = 3, cmMono = MODE_MONO
   }
 
-  /// <summary>
-  /// Values are the item indices of cbMode. The C# demo names some of the same slots differently;
-  /// those names are aliases of the slot, for example vfmPreviewAndCapture = vfmVideoCapture.
-  /// </summary>
   public enum SymeTixMode {
     vfmVideoPreview = 0, vfmPreview = vfmVideoPreview,
     vfmVideoCapture = 1, vfmPreviewAndCapture = vfmVideoCapture,
-    vfmAudioPreview = 2, vfmLivePreview = vfmAudioPreview,
-    vfmAudioCapture = 3, vfmCaptureOnly = vfmAudioCapture,
+    vfmAudioPreview = 2,
+    vfmAudioCapture = 3,
     vfmScreenPreview = 4,
     vfmScreenCapture = 5, vfmScreenPreviewAndCapture = vfmScreenCapture,
     vfmIPPreview = 6,
-    vfmIPCapture = 7, vfmIPPreviewAndCapture = vfmIPCapture
+    vfmIPCapture = 7, vfmIPPreviewAndCapture = vfmIPCapture,
+    vfmLivePreview = 8,
+    vfmCaptureOnly = 9
   }
 
-  /// <summary>
-  /// Values are the item indices of cbOutputFormat. The C# demo's ofm names are aliases of the
-  /// slot they share with the VB.NET demo's vf names.
-  /// </summary>
   public enum SymeTixOutputFormat {
     vfAVI = 0, ofmAVI = vfAVI,
-    vfAVI_OpenDML = 1, ofmMOV = vfAVI_OpenDML,
-    vfASF = 2, ofmWRITER = vfASF,
+    vfAVI_OpenDML = 1,
+    vfASF = 2,
     vfDV = 3, ofmDV = vfDV,
-    vfACM = 4, ofmMP4 = vfACM,
-    vfMP3 = 5, ofmMPEG1 = vfMP3,
+    vfACM = 4,
+    vfMP3 = 5,
     vfWMV = 6, ofmWMV = vfWMV,
     vfCustom = 7, ofmCustom = vfCustom,
-    vfImageFile = 8, ofmPLAY = vfImageFile,
-    vfInternalEncoder = 9, ofmMPEG2 = vfInternalEncoder,
+    vfImageFile = 8,
+    vfInternalEncoder = 9,
     vfWebM = 10, ofmWebM = vfWebM,
-    vfFFMPEG = 11, ofmFFMPEG = vfFFMPEG
+    vfFFMPEG = 11, ofmFFMPEG = vfFFMPEG,
+    ofmMOV = 12,
+    ofmWRITER = 13,
+    ofmMP4 = 14,
+    ofmMPEG1 = 15,
+    ofmPLAY = 16,
+    ofmMPEG2 = 17
   }
 
-  /// <summary>
-  /// Two slots: the page a settings button tries first and the one it falls back to. Each caller
-  /// spells them its own way (Config/Compression, vfppMain/vfppDecoder, PropPageDialog/Output).
-  /// </summary>
   public enum SymeTixPropertyPage {
-    VFPropertyPage_Config = 0, vfppMain = VFPropertyPage_Config, PropPageDialog = VFPropertyPage_Config,
-    VFPropertyPage_Compression = 1, vfppDecoder = VFPropertyPage_Compression, PropPageOutput = VFPropertyPage_Compression
+    VFPropertyPage_Config = 0,
+    VFPropertyPage_Compression = 1,
+    vfppMain = 2,
+    vfppDecoder = 3,
+    PropPageDialog = 4,
+    PropPageOutput = 5
   }
 
-  /// <summary>
-  /// Values are the item indices of cbResizeMode; the C# demo's vfrm names alias the same slots.
-  /// </summary>
   public enum SymeTixResizeMode {
-    resFisheye = 0, vfrmStretchOrCrop = resFisheye,
-    resHelper = 1, vfrmShrink = resHelper,
-    resISRd1_2 = 2, vfrmEnlarge = resISRd1_2,
-    resISRd1_4 = 3, vfrmStretch = resISRd1_4
+    resFisheye = 0,
+    resHelper = 1,
+    resISRd1_2 = 2,
+    resISRd1_4 = 3,
+    vfrmStretchOrCrop = 4,
+    vfrmShrink = 5,
+    vfrmEnlarge = 6,
+    vfrmStretch = 7
   }
 
   public enum SymeTixRotateMode {
-    vfrDegree0 = 0,
-    vfrDegree90 = 1,
-    vfrDegree180 = 2,
-    vfrDegree270 = 3
   }
 
   public enum SymeTixSpecFilterType {
@@ -145,35 +122,27 @@ namespace VideoCapture6AX {
   }
 
   /// <summary>
-  /// Cast from cbTextLogoAlign.SelectedIndex, so values follow the combo's item order. The same
-  /// holds for the antialiasing, draw, effect, gradient and shape enums of the text logo.
+  /// Values are the item indices of cbTextLogoAlign.
   /// </summary>
   public enum SymeTixTextAlign {
-    vftaLeft = 0,
-    vftaCenter = 1,
-    vftaRight = 2
   }
 
+  /// <summary>
+  /// Values are the item indices of cbTextLogoAntialiasing.
+  /// </summary>
   public enum SymeTixTextAntialiasingMode {
-    vftamSystemDefault = 0,
-    vftamSingleBitPerPixelGridFit = 1,
-    vftamSingleBitPerPixel = 2,
-    vftamAntiAliasGridFit = 3,
-    vftamAntiAlias = 4,
-    vftamClearTypeGridFit = 5
   }
 
+  /// <summary>
+  /// Values are the item indices of cbTextLogoDrawMode.
+  /// </summary>
   public enum SymeTixTextDrawMode {
-    vftdmDefault = 0,
-    vftdmHighSpeed = 1,
-    vftdmHighQuality = 2
   }
 
+  /// <summary>
+  /// Values are the item indices of cbTextLogoEffectrMode.
+  /// </summary>
   public enum SymeTixTextEffectMode {
-    vftemNone = 0,
-    vftemOutline = 1,
-    vftemShadow = 2,
-    vftemGlow = 3
   }
 
   public enum SymeTixTextFlipMode {
@@ -183,11 +152,10 @@ namespace VideoCapture6AX {
     vftfHorizontalAndVertical = 3
   }
 
+  /// <summary>
+  /// Values are the item indices of cbTextLogoGradMode.
+  /// </summary>
   public enum SymeTixTextGradientMode {
-    vftgmHorizontal = 0,
-    vftgmVertical = 1,
-    vftgmForwardDiagonal = 2,
-    vftgmBackwardDiagonal = 3
   }
 
   public enum SymeTixTextRotationMode {
@@ -197,10 +165,10 @@ namespace VideoCapture6AX {
     vftrDegree270 = 3
   }
 
+  /// <summary>
+  /// Values are the item indices of cbTextLogoShapeType.
+  /// </summary>
   public enum SymeTixTextShapeType {
-    vftstRectangle = 0,
-    vftstRoundedRectangle = 1,
-    vftstEllipse = 2
   }
 
   public enum SymeTixVideoCapAdjust {
@@ -210,15 +178,13 @@ namespace VideoCapture6AX {
     avcSaturation = 3, VFVideoCapAdjust_Saturation = avcSaturation
   }
 
-  /// <summary>
-  /// Slots follow the renderer radios VMR9, EVR, VR and the fallback when none of them is checked.
-  /// The fallback, called vrVMR7, vrOverlayMixer or VFVideoRenderer_Undefined, is 0.
-  /// </summary>
   public enum SymeTixVideoRenderer {
-    vrVMR7 = 0, vrOverlayMixer = vrVMR7, VFVideoRenderer_Undefined = vrVMR7,
+    VFVideoRenderer_Undefined = 0,
     vrVR = 1, vrVideoRenderer = vrVR, VFVideoRenderer_VR = vrVR,
     vrVMR9 = 2, VFVideoRenderer_VMR9 = vrVMR9,
-    vrEVR = 3, VFVideoRenderer_EVR = vrEVR
+    vrEVR = 3, VFVideoRenderer_EVR = vrEVR,
+    vrVMR7 = 4,
+    vrOverlayMixer = 5
   }
 
   public enum SymeTixVorbisMode {
@@ -248,7 +214,7 @@ namespace VideoCapture6AX {
   }
 
   /// <summary>
-  /// Slots follow the DV resolution radios; the last is the fallback (DC quarter, vfDCAM).
+  /// DV decoder resolutions: full, half, quarter and DC.
   /// </summary>
   public enum TxVFDVVideoResolution {
     resFull = 0, vfFull = resFull,
@@ -257,61 +223,56 @@ namespace VideoCapture6AX {
     resDCQuarter = 3, vfDCAM = resDCQuarter
   }
 
-  /// <summary>
-  /// Values are the item indices of cbFFOutputFormat. The two demos put different names on the same
-  /// index, so the C# demo's of names alias the slot, not the like-named ff member.
-  /// </summary>
   public enum TxVFFFMPEGOutputFormat {
-    ffAVI = 0, ofTS = ffAVI,
-    ffFlashVideo = 1, ofPS = ffFlashVideo,
-    ffMKV = 2, ofES = ffMKV,
-    ffMOV = 3, ofMP4 = ffMOV,
-    ffMP4 = 4, ofMOV = ffMP4,
-    ffMPEG = 5, ofMP3 = ffMPEG,
-    ffCustom = 6, ofAC3 = ffCustom,
-    ffTS = 7, of3GP = ffTS
+    ffAVI = 0,
+    ffFlashVideo = 1,
+    ffMKV = 2,
+    ffMOV = 3, ofMOV = ffMOV,
+    ffMP4 = 4, ofMP4 = ffMP4,
+    ffMPEG = 5,
+    ffCustom = 6,
+    ffTS = 7, ofTS = ffTS,
+    ofPS = 8,
+    ofES = 9,
+    ofMP3 = 10,
+    ofAC3 = 11,
+    of3GP = 12
   }
 
-  /// <summary>
-  /// Values are the item indices of cbFFConstaint.
-  /// </summary>
   public enum TxVFFFMPEGTVSystem {
-    AutoDetect = 0, ttNone = AutoDetect,
+    AutoDetect = 0,
     FullPAL = 1, ttPAL = FullPAL,
     FullNTSC = 2, ttNTSC = FullNTSC,
-    Film = 3, ttFilm = Film
+    Film = 3, ttFilm = Film,
+    ttNone = 4
   }
 
   public enum TxVFFFTSize {
-    fft256 = 0,
-    fft512 = 1,
-    fft1024 = 2,
-    fft2048 = 3,
-    fft4096 = 4
   }
 
-  /// <summary>
-  /// Values are the item indices of cbIPCameraType; the C# demo's ipc names alias the same slots.
-  /// </summary>
   public enum TxVFIPSource {
-    ipsJPEG = 0, ipcCustom = ipsJPEG,
+    ipsJPEG = 0,
     ipsMJPEG = 1, ipcMJPEG = ipsMJPEG,
-    ipsRTSP = 2, ipcStream = ipsRTSP,
-    ipsMMS = 3, ipcMotion = ipsMMS,
-    ipsHTTP = 4, ipcNetCam = ipsHTTP,
-    ipsFFMPEG = 5, ipcTinyCam = ipsFFMPEG
+    ipsRTSP = 2,
+    ipsMMS = 3,
+    ipsHTTP = 4,
+    ipsFFMPEG = 5,
+    ipcCustom = 6,
+    ipcStream = 7,
+    ipcMotion = 8,
+    ipcNetCam = 9,
+    ipcTinyCam = 10
   }
 
   /// <summary>
-  /// Cast from cbPIPMode.SelectedIndex, so values follow the combo's item order.
+  /// Values are the item indices of cbPIPMode.
   /// </summary>
   public enum TxVFPIPMode {
-    vfpipmCustom = 0,
-    vfpipmHorizontal = 1,
-    vfpipmVertical = 2,
-    vfpipmMosaic = 3
   }
 
+  /// <summary>
+  /// Values are the item indices of cbWMVTVFormat.
+  /// </summary>
   public enum TxVFTVSystem {
     vftvsNone = 0,
     vftvsPAL = 1,
@@ -326,7 +287,7 @@ namespace VideoCapture6AX {
   }
 
   /// <summary>
-  /// Values are the item indices of cbWMVVideoMode.
+  /// Values are the item indices of cbWMVVideoMode and cbWMVAudioMode.
   /// </summary>
   public enum TxVFWMVStreamMode {
     vfwsmOneVBRFile = 0,
@@ -335,24 +296,15 @@ namespace VideoCapture6AX {
     vfwsmOneQualityBasedVBRFile = 3
   }
 
-  /// <summary>
-  /// Values are the item indices of cbWebMVideoEndUsageMode. The demos order the same words
-  /// differently, so aliases follow the index: vp8eumCQ = EUM_CBR, vp8eumCBR = EUM_VBR,
-  /// vp8eumVBR = EUM_CQ.
-  /// </summary>
   public enum TxVP8EndUsageMode {
-    EUM_CBR = 0, vp8eumCQ = EUM_CBR,
-    EUM_VBR = 1, vp8eumCBR = EUM_VBR,
-    EUM_CQ = 2, vp8eumVBR = EUM_CQ
+    EUM_CBR = 0, vp8eumCBR = EUM_CBR,
+    EUM_VBR = 1, vp8eumVBR = EUM_VBR,
+    EUM_CQ = 2, vp8eumCQ = EUM_CQ
   }
 
-  /// <summary>
-  /// Values are the item indices of cbWebMVideoQuality; as with the end-usage mode, aliases follow
-  /// the index, so vp8qmBest = QM_GOOD and vp8qmGood = QM_BEST.
-  /// </summary>
   public enum TxVP8QualityMode {
-    QM_GOOD = 0, vp8qmBest = QM_GOOD,
-    QM_BEST = 1, vp8qmGood = QM_BEST,
+    QM_GOOD = 0, vp8qmGood = QM_GOOD,
+    QM_BEST = 1, vp8qmBest = QM_BEST,
     QM_REALTIME = 2, vp8qmRT = QM_REALTIME
   }
 }

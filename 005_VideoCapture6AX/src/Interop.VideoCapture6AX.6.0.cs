@@ -2685,8 +2685,6 @@ namespace VideoCapture6AX
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             get;
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-            set;
         }
 
         [System.Runtime.InteropServices.DispId(574)]
@@ -3171,15 +3169,6 @@ namespace VideoCapture6AX
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             get;
-        }
-
-        [System.Runtime.InteropServices.DispId(670)]
-        bool CtlVisible
-        {
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-            get;
-            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-            set;
         }
 
         [System.Runtime.InteropServices.DispId(671)]

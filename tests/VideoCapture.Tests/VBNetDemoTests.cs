@@ -80,6 +80,26 @@ namespace VideoCapture.Tests
         }
 
         [Fact]
+        public void FfmpegAndWebMOutputTellTheChosenContainerAndModes()
+        {
+            using (FormDriver demo = Open())
+            {
+                AxSymeTixVideoCapture6 capture = demo.VideoCapture;
+                demo.Pick("cbOutputFormat", 11);
+                demo.Pick("cbFFOutputFormat", 4);
+                demo.Click("btStart");
+                Assert.Equal(TxVFFFMPEGOutputFormat.ofMP4, capture.FFMPEG_OutputFormat);
+
+                demo.Pick("cbOutputFormat", 10);
+                demo.Pick("cbWebMVideoEndUsageMode", 2);
+                demo.Pick("cbWebMVideoQuality", 1);
+                demo.Click("btStart");
+                Assert.Equal(TxVP8EndUsageMode.vp8eumCQ, capture.WebM_Video_EndUsage);
+                Assert.Equal(TxVP8QualityMode.vp8qmBest, capture.WebM_Video_Mode);
+            }
+        }
+
+        [Fact]
         public void StartFromAnIpCameraTakesItsAddressAndType()
         {
             using (FormDriver demo = Open())
