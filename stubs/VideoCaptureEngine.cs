@@ -5,8 +5,9 @@
 // as one line. X_GetCount/X_GetItem (X_GetName) lists come from VideoCaptureEngine.txt here.
 // Start/Stop/Pause/Resume set Status and fire OnStart/OnStop through its connection point;
 // Start in a device mode whose Video_CaptureDevice is not listed fires OnError instead.
-// Frame_Save writes a blank image, TVTuner_TuneChannels_Start reports the listed channels,
-// Network_Streaming_URL is built from this machine's name and the port set. No media is produced.
+// Frame_Save writes a blank image, TVTuner_TuneChannels_Start reports the listed channels (in
+// FM Radio mode the listed stations within the FM tuning range), Network_Streaming_URL is built
+// from this machine's name and the port set. No media is produced.
 using System;
 using System.Collections.Generic;
 using System.Drawing;
@@ -121,6 +122,17 @@ namespace AxVideoCapture6AX
                     return null;
                 case "TVTuner_TuneChannels_Start":
                     List<string> channels = List("TVTuner_Channels");
+                    if ((string)Get("TVTuner_Mode", typeof(string)) == "FM Radio")
+                    {
+                        // An FM scan finds the listed stations between its start and stop
+                        // frequencies, each as channel -1.
+                        int start = (int)Get("TVTuner_FM_Tuning_StartFrequency", typeof(int));
+                        int stop = (int)Get("TVTuner_FM_Tuning_StopFrequency", typeof(int));
+                        channels = (from station in List("TVTuner_FM_Stations")
+                                    let frequency = int.Parse(station.Split(';')[0])
+                                    where frequency >= start && frequency <= stop
+                                    select "-1;" + station).ToList();
+                    }
                     for (int i = 0; i < channels.Count; i++)
                     {
                         string[] parts = channels[i].Split(';');

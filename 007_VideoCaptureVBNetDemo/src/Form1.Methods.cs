@@ -313,9 +313,15 @@ namespace VideoCapture_VBNet_Demo
         private void VideoCapture1_OnTVTunerTuneChannels(object sender, AxVideoCapture6AX.ISymeTixVideoCapture6Events_OnTVTunerTuneChannelsEvent e)
         {
             pbChannels.Value = e.progress;
-            // Only channels where a signal was found are offered in the channel list.
+            // Only channels where a signal was found are offered in the channel list; an FM Radio
+            // scan lists them by frequency.
             if (e.signalPresent)
-                cbTVChannel.Items.Add(e.channel.ToString());
+            {
+                if ("FM Radio" == cbTVMode.Text)
+                    cbTVChannel.Items.Add(e.frequency.ToString());
+                else
+                    cbTVChannel.Items.Add(e.channel.ToString());
+            }
         }
     }
 }

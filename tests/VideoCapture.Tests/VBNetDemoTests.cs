@@ -197,19 +197,24 @@ namespace VideoCapture.Tests
             using (FormDriver demo = Open())
             {
                 AxSymeTixVideoCapture6 capture = demo.VideoCapture;
+                demo.Pick("cbTVMode", 0);
+                demo.Click("btStartTune");
+                Assert.Equal(new[] { "2", "4" }, Items(demo, "cbTVChannel"));
+                Assert.Equal(100, demo.Find<ProgressBar>("pbChannels").Value);
+                demo.Pick("cbTVChannel", 1);
+                Assert.Equal(4, capture.TVTuner_Channel);
+
                 demo.Pick("cbTVMode", 1);
                 demo.Click("btStartTune");
                 Assert.Equal("FM Radio", capture.TVTuner_Mode);
-                Assert.Equal(100000000, capture.TVTuner_FM_Tuning_StartFrequency);
-                Assert.Equal(new[] { "2", "4" }, Items(demo, "cbTVChannel"));
-                Assert.Equal(100, demo.Find<ProgressBar>("pbChannels").Value);
-
+                Assert.Equal(new[] { "100100000", "107700000" }, Items(demo, "cbTVChannel"));
                 demo.Pick("cbTVChannel", 1);
-                Assert.Equal(4, capture.TVTuner_Channel);
-                demo.Type("edChannel", "61250000");
-                demo.Click("btUseThisChannel");
                 Assert.Equal(-1, capture.TVTuner_Channel);
-                Assert.Equal(61250000, capture.TVTuner_Frequency);
+                Assert.Equal(107700000, capture.TVTuner_Frequency);
+
+                demo.Type("edChannel", "5");
+                demo.Click("btUseThisChannel");
+                Assert.Equal(5, capture.TVTuner_Channel);
             }
         }
 
