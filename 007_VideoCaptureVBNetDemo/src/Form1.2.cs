@@ -515,9 +515,9 @@ namespace VideoCapture_VBNet_Demo
             ClientIP ="";
             int ClientUserID = 0;
 
-            // ListView.Clear removes the columns as well as the items, so only the rows added
+            // Only the items are cleared and the columns are kept, so only the rows added
             // below remain.
-            this.lvNetworkClients.Clear();
+            this.lvNetworkClients.Items.Clear();
 
             int i;
             var loopTo = checked(this.VideoCapture1.Network_Streaming_Clients_GetCount() - 1);

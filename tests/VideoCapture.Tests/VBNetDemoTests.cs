@@ -408,6 +408,7 @@ namespace VideoCapture.Tests
                 clients.Items.Add("gone");
                 demo.Click("btRefreshClients");
                 Assert.Empty(clients.Items);
+                Assert.Equal(3, clients.Columns.Count);
             }
         }
 
