@@ -260,12 +260,12 @@ namespace VideoCapture_VBNet_Demo
         {
             if (lbOSDLayers.SelectedIndex != -1)
             {
-                Font selFon = edOSDText.Font;
+                Font selFont = edOSDText.Font;
                 Color selColor = edOSDText.ForeColor;
                 // Math.Round uses banker's rounding on the point size, so 10.5 becomes 10 and 11.5
                 // becomes 12. The text color comes from the edit box's ForeColor, which
                 // btOSDSelectFont_Click sets.
-                VideoCapture1.OSD_Layers_Draw_Text(lbOSDLayers.SelectedIndex, Convert.ToInt32(edOSDTextLeft.Text), Convert.ToInt32(edOSDTextTop.Text), edOSDText.Text, selFon.Name, (int)Math.Round(selFon.Size), selFon.Bold, selFon.Italic, selFon.Underline, selFon.Strikeout, Get24bColorAsUInt(selColor), 255);
+                VideoCapture1.OSD_Layers_Draw_Text(lbOSDLayers.SelectedIndex, Convert.ToInt32(edOSDTextLeft.Text), Convert.ToInt32(edOSDTextTop.Text), edOSDText.Text, selFont.Name, (int)Math.Round(selFont.Size), selFont.Bold, selFont.Italic, selFont.Underline, selFont.Strikeout, Get24bColorAsUInt(selColor), 255);
             }
         }
 

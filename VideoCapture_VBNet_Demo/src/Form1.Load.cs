@@ -208,11 +208,6 @@ namespace VideoCapture_VBNet_Demo
         {
             int nmin = 0, nmax = 0, nstep = 0, ncurrent = 0, tunerIndex = 0;
             bool auto = false;
-            auto = false;
-            nmax = 0;
-            ncurrent = 0;
-            nstep = 0;
-            nmin = 0;
             if (cbVideoInputDevice.SelectedIndex != -1)
             {
                 VideoCapture1.Video_CaptureDevice = cbVideoInputDevice.Text;

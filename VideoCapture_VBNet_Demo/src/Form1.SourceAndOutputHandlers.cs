@@ -28,26 +28,26 @@ namespace VideoCapture_VBNet_Demo
         private void btVideoSettings_Click(System.Object sender, System.EventArgs e)
         {
             string VCodec = this.cbVideoCodecs.Text;
-            bool B = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            bool HasDialog = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
 
             // The Config page is preferred and Compression is the fallback. If neither exists,
             // nothing is shown.
-            if (B)
+            if (HasDialog)
                 this.VideoCapture1.Video_Codec_Show_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
+                HasDialog = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
                     this.VideoCapture1.Video_Codec_Show_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void cbAudioCodecs_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbAudioCodecs.Text;
+            string CodecName = this.cbAudioCodecs.Text;
             // The non-short-circuit | queries both pages. The button is enabled if the codec has
             // either one.
-            this.btAudioSettings.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            this.btAudioSettings.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbAudioInputFormat_SelectedIndexChanged(System.Object sender, System.EventArgs e)
@@ -67,10 +67,10 @@ namespace VideoCapture_VBNet_Demo
 
         private void cbCrossbarInput_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string InpAReserved = "";
-            string InpVReserved = "";
+            string RelatedInputPin = "";
+            string RelatedOutputPin = "";
             if (this.cbCrossbarInput.SelectedIndex != -1)
-                this.VideoCapture1.Video_CaptureDevice_CrossBar_GetRelated(this.cbCrossbarInput.Text, this.cbCrossbarOutput.Text, ref InpAReserved, ref InpVReserved);
+                this.VideoCapture1.Video_CaptureDevice_CrossBar_GetRelated(this.cbCrossbarInput.Text, this.cbCrossbarOutput.Text, ref RelatedInputPin, ref RelatedOutputPin);
         }
 
         private void cbCrossbarOutput_SelectedIndexChanged(System.Object sender, System.EventArgs e)
@@ -176,42 +176,42 @@ namespace VideoCapture_VBNet_Demo
 
         private void btSaveScreenshot_Click(System.Object sender, System.EventArgs e)
         {
-            var N = DateTime.Now;
+            var Time = DateTime.Now;
             // The name is built from the time of day only, without zero padding. For example,
             // 09:05:03.007 gives "9_5_3_7". The date is not part of the name, so the same time on
             // another day produces the same file name.
-            string S = N.Hour + "_" + N.Minute + "_" + N.Second + "_" + N.Millisecond;
+            string FileName = Time.Hour + "_" + Time.Minute + "_" + Time.Second + "_" + Time.Millisecond;
             // Index -1 or any index above 4 matches no case, so nothing is saved.
             switch (this.cbImageType.SelectedIndex)
             {
                 case 0:
                     {
-                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + S + ".bmp", VideoCapture6AX.SymeTixImageFormat.VFImage_BMPFormat, 0);
+                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + FileName + ".bmp", VideoCapture6AX.SymeTixImageFormat.VFImage_BMPFormat, 0);
                         break;
                     }
 
                 case 1:
                     {
                         // Only the JPEG format uses the quality slider. The other formats pass 0.
-                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + S + ".jpg", VideoCapture6AX.SymeTixImageFormat.VFImage_JPEGFormat, this.tbJPEGQuality.Value);
+                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + FileName + ".jpg", VideoCapture6AX.SymeTixImageFormat.VFImage_JPEGFormat, this.tbJPEGQuality.Value);
                         break;
                     }
 
                 case 2:
                     {
-                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + S + ".gif", VideoCapture6AX.SymeTixImageFormat.VFImage_GIFFormat, 0);
+                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + FileName + ".gif", VideoCapture6AX.SymeTixImageFormat.VFImage_GIFFormat, 0);
                         break;
                     }
 
                 case 3:
                     {
-                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + S + ".png", VideoCapture6AX.SymeTixImageFormat.VFImage_PNGFormat, 0);
+                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + FileName + ".png", VideoCapture6AX.SymeTixImageFormat.VFImage_PNGFormat, 0);
                         break;
                     }
 
                 case 4:
                     {
-                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + S + ".tiff", VideoCapture6AX.SymeTixImageFormat.VFImage_TIFFFormat, 0);
+                        this.VideoCapture1.Frame_Save(this.edScreenshotsFolder.Text + "\\" + FileName + ".tiff", VideoCapture6AX.SymeTixImageFormat.VFImage_TIFFFormat, 0);
                         break;
                     }
             }
@@ -289,39 +289,39 @@ namespace VideoCapture_VBNet_Demo
 
         private void cbCustomAudioCodecs_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomAudioCodecs.Text;
-            this.btCustomAudioCodecSettings.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            string CodecName = this.cbCustomAudioCodecs.Text;
+            this.btCustomAudioCodecSettings.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbAudioCodecs2_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbAudioCodecs2.Text;
-            this.btAudioSettings2.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            string CodecName = this.cbAudioCodecs2.Text;
+            this.btAudioSettings2.Enabled = this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbCustomDSFilterV_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomDSFilterV.Text;
+            string FilterName = this.cbCustomDSFilterV.Text;
             // The settings button is enabled if the filter has a Config or a Compression page.
-            this.btCustomDSFiltersVSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            this.btCustomDSFiltersVSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbCustomDSFilterA_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomDSFilterA.Text;
-            this.btCustomDSFiltersASettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            string FilterName = this.cbCustomDSFilterA.Text;
+            this.btCustomDSFiltersASettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbCustomMuxer_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomMuxer.Text;
-            this.btCustomMuxerSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            string FilterName = this.cbCustomMuxer.Text;
+            this.btCustomMuxerSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void cbCustomFilewriter_SelectedIndexChanged(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomFilewriter.Text;
-            this.btCustomFilewriterSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+            string FilterName = this.cbCustomFilewriter.Text;
+            this.btCustomFilewriterSettings.Enabled = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config) | this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
         }
 
         private void rbVR_CheckedChanged(System.Object sender, System.EventArgs e)
@@ -384,90 +384,90 @@ namespace VideoCapture_VBNet_Demo
 
         private void btCustomAudioCodecSettings_Click(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomAudioCodecs.Text;
-            bool B = this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            string CodecName = this.cbCustomAudioCodecs.Text;
+            bool HasDialog = this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
 
-            if (B)
-                this.VideoCapture1.Audio_Codec_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            if (HasDialog)
+                this.VideoCapture1.Audio_Codec_Show_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
                 // The Config page is preferred and Compression is the fallback. If neither exists,
                 // nothing is shown.
-                B = this.VideoCapture1.Audio_Codec_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
-                    this.VideoCapture1.Audio_Codec_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                HasDialog = this.VideoCapture1.Audio_Codec_Has_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
+                    this.VideoCapture1.Audio_Codec_Show_Dialog(CodecName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void btCustomDSFiltersASettings_Click(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomDSFilterA.Text;
-            bool B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            string FilterName = this.cbCustomDSFilterA.Text;
+            bool HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
 
-            if (B)
-                this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            if (HasDialog)
+                this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
-                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
+                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void btCustomDSFiltersVSettings_Click(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomDSFilterV.Text;
-            bool B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
-            if (B)
-                this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            string FilterName = this.cbCustomDSFilterV.Text;
+            bool HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            if (HasDialog)
+                this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
-                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
+                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void btCustomFilewriterSettings_Click(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomFilewriter.Text;
-            bool B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            string FilterName = this.cbCustomFilewriter.Text;
+            bool HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
 
-            if (B)
-                this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            if (HasDialog)
+                this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
-                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
+                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void btCustomMuxerSettings_Click(System.Object sender, System.EventArgs e)
         {
-            string C = this.cbCustomMuxer.Text;
-            bool B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
-            if (B)
-                this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            string FilterName = this.cbCustomMuxer.Text;
+            bool HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            if (HasDialog)
+                this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.DirectShow_Filter_Has_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
-                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(C, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                HasDialog = this.VideoCapture1.DirectShow_Filter_Has_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
+                    this.VideoCapture1.DirectShow_Filter_Show_Dialog(FilterName, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
 
         private void btCustomVideoCodecSettings_Click(System.Object sender, System.EventArgs e)
         {
             string VCodec = this.cbCustomVideoCodecs.Text;
-            bool B = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
+            bool HasDialog = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
 
-            if (B)
+            if (HasDialog)
                 this.VideoCapture1.Video_Codec_Show_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Config);
             else
             {
-                B = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
-                if (B)
+                HasDialog = this.VideoCapture1.Video_Codec_Has_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
+                if (HasDialog)
                     this.VideoCapture1.Video_Codec_Show_Dialog(VCodec, VideoCapture6AX.SymeTixPropertyPage.VFPropertyPage_Compression);
             }
         }
@@ -509,11 +509,11 @@ namespace VideoCapture_VBNet_Demo
 
         private void btRefreshClients_Click(System.Object sender, System.EventArgs e)
         {
-            string ClientIP, DefConnName;
-            System.Windows.Forms.ListViewItem Li = new System.Windows.Forms.ListViewItem();
-            DefConnName = "";
+            string ClientIP, ClientDNSName;
+            System.Windows.Forms.ListViewItem Li;
+            ClientDNSName = "";
             ClientIP ="";
-            int ClientUserID = 0;
+            int ClientPort = 0;
 
             // Only the items are cleared and the columns are kept, so only the rows added
             // below remain.
@@ -525,12 +525,11 @@ namespace VideoCapture_VBNet_Demo
             {
                 Li = new System.Windows.Forms.ListViewItem();
                 // The same ref variables are reused on each pass and overwritten by each call.
-                this.VideoCapture1.Network_Streaming_Clients_GetInfo(i, ref ClientUserID, ref ClientIP, ref DefConnName);
-                // The first column holds the list index, followed by the IP address and the user
-                // ID.
+                this.VideoCapture1.Network_Streaming_Clients_GetInfo(i, ref ClientPort, ref ClientIP, ref ClientDNSName);
+                // The first column holds the list index, followed by the IP address and the port.
                 Li.Text = i.ToString();
                 Li.SubItems.Add(ClientIP);
-                Li.SubItems.Add(ClientUserID.ToString());
+                Li.SubItems.Add(ClientPort.ToString());
                 this.lvNetworkClients.Items.Add(Li);
             }
         }

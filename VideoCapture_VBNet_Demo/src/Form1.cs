@@ -1,5 +1,4 @@
 using System;
-using System.Runtime.CompilerServices;
 using System.Security.Permissions;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
@@ -553,7 +552,7 @@ namespace VideoCapture_VBNet_Demo
 			{
 				// The text logo is built by reusing its own update handler with this click's
 				// arguments.
-				this.btTextLogoUpdateParams_Click(RuntimeHelpers.GetObjectValue(sender), e);
+				this.btTextLogoUpdateParams_Click(sender, e);
 			}
 
 			VideoCapture1.ChromaKey_Enabled = this.cbChromaKeyEnabled.Checked;
@@ -714,7 +713,7 @@ namespace VideoCapture_VBNet_Demo
 			{
 				// Motion detection settings come from its own update handler, run only when
 				// detection is enabled.
-				this.btMotDetUpdateSettings_Click(RuntimeHelpers.GetObjectValue(sender), e);
+				this.btMotDetUpdateSettings_Click(sender, e);
 			}
 
 			VideoCapture1.Audio_VU_Meters_Enabled = this.cbVUMeters.Checked;
