@@ -111,7 +111,7 @@ namespace AxVideoCapture6AX {
                 // GetColorFromOleColor reads the 32-bit OLE_COLOR as 0x00BBGGRR, so a raw value of
                 // 0x000000FF comes back as pure red, not blue. The Color it returns is always
                 // fully opaque.
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style1_BackColor)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style1_BackColor);
             }
             set {
                 if ((this.ocx == null)) {
@@ -143,7 +143,7 @@ namespace AxVideoCapture6AX {
                         "Audio_VU_Meters_Style1_MainColor",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style1_MainColor)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style1_MainColor);
             }
             set {
                 if ((this.ocx == null)) {
@@ -167,7 +167,7 @@ namespace AxVideoCapture6AX {
                         "Audio_VU_Meters_Style2_BackColor",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_BackColor)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_BackColor);
             }
             set {
                 if ((this.ocx == null)) {
@@ -195,7 +195,7 @@ namespace AxVideoCapture6AX {
                         "Audio_VU_Meters_Style2_BackColor2",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_BackColor2)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_BackColor2);
             }
             set {
                 if ((this.ocx == null)) {
@@ -219,7 +219,7 @@ namespace AxVideoCapture6AX {
                         "Audio_VU_Meters_Style2_FadeColor",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_FadeColor)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_FadeColor);
             }
             set {
                 if ((this.ocx == null)) {
@@ -295,7 +295,7 @@ namespace AxVideoCapture6AX {
                         "Audio_VU_Meters_Style2_MainColor",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_MainColor)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Audio_VU_Meters_Style2_MainColor);
             }
             set {
                 if ((this.ocx == null)) {
@@ -346,7 +346,7 @@ namespace AxVideoCapture6AX {
                         "Background_Color",
                         System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Background_Color)));
+                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.Background_Color);
             }
             set {
                 if ((this.ocx == null)) {

@@ -480,16 +480,13 @@ namespace AxVideoCapture6AX {
         }
 
         /// <summary>
-        /// The component's return value is converted to double with an explicit cast. The result is
-        /// not scaled or clamped here.
+        /// The component's return value is not scaled or clamped here.
         /// </summary>
         public virtual double Audio_Effects_DynamicAmplify_GetCurrentAmp(int iD) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_DynamicAmplify_GetCurrentAmp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The explicit cast keeps the declared return type as double whatever numeric type the
-            // interop signature uses.
-            double retVal = ((double)(this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(iD)));
+            double retVal = this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(iD);
             return retVal;
         }
 

@@ -6,7 +6,7 @@ namespace VideoCapture6AX
     /// every cast to this type fails with InvalidCastException.
     /// </summary>
     [System.Runtime.InteropServices.ComImport()]
-    [System.Runtime.InteropServices.TypeLibType((short)4160)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.Guid("6D83F13D-C4A8-49BE-913D-C651894BF99D")]
     public interface ISymeTixVideoCapture6
     {

@@ -8,10 +8,8 @@ namespace VideoCapture6AX
 	{
 		private void Init()
 		{
-			System.Runtime.InteropServices.ComTypes.IConnectionPoint objTemp;
-			System.Guid guid = new System.Guid(new byte[]{34, 028, 100, 214, 113, 221, 051, 067, 149, 179, 148, 052, 064, 029, 250, 210});
-			m_ConnectionPointContainer.FindConnectionPoint(ref guid, out objTemp);
-			m_ConnectionPoint  = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)objTemp;
+			System.Guid guid = typeof(ISymeTixVideoCapture6Events).GUID;
+			m_ConnectionPointContainer.FindConnectionPoint(ref guid, out m_ConnectionPoint);
 
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}

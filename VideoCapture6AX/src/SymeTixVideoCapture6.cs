@@ -231,8 +231,8 @@ namespace VideoCapture6AX {
     }
 
     /// <summary>
-    /// hFrame comes before hDiff here, matching the interface declaration at 18 rather than
-    /// OnChangedFrame.
+    /// hFrame comes before hDiff here, matching the interface's OnChangedFrameI declaration rather
+    /// than OnChangedFrame.
     /// </summary>
     public void OnChangedFrameI(int hFrame, int hDiff, int diffTop, int diffLeft, int diffHeight, int diffWidth, int frameHeight, int frameWidth, double diffPercent, double changedPerc)
     {
