@@ -18,14 +18,12 @@ namespace AxVideoCapture6AX
             // reaches the control before then. Every wrapper method below repeats the same guard
             // with its own name.
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_GetBalance", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Audio_OutputDevice_GetBalance();
-            return retval;
+            return ocx.Audio_OutputDevice_GetBalance();
         }
         public virtual int Audio_OutputDevice_GetVolume()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Audio_OutputDevice_GetVolume", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Audio_OutputDevice_GetVolume();
-            return retval;
+            return ocx.Audio_OutputDevice_GetVolume();
         }
         public virtual void Audio_OutputDevice_SetBalance(int balance)
         {
@@ -49,8 +47,7 @@ namespace AxVideoCapture6AX
         public virtual bool Background_Image_SetFromFile(string filename)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Background_Image_SetFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.Background_Image_SetFromFile(filename);
-            return retval;
+            return ocx.Background_Image_SetFromFile(filename);
         }
         /// <summary>
         /// filter goes to the control as given. Any handling of duplicates or empty names is the
@@ -69,8 +66,7 @@ namespace AxVideoCapture6AX
         public virtual int DirectShow_Filters_GetCount()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.DirectShow_Filters_GetCount();
-            return retval;
+            return ocx.DirectShow_Filters_GetCount();
         }
         /// <summary>
         /// No bounds check is made here. index goes to the control as given, and any range rule or
@@ -79,8 +75,7 @@ namespace AxVideoCapture6AX
         public virtual string DirectShow_Filters_GetItem(int index)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
-            string retval = ocx.DirectShow_Filters_GetItem(index);
-            return retval;
+            return ocx.DirectShow_Filters_GetItem(index);
         }
         /// <summary>
         /// The wrapper enforces no order between this call and the ProblemFilters GetCount and
@@ -94,8 +89,7 @@ namespace AxVideoCapture6AX
         public virtual int DirectShow_Filters_ProblemFilters_GetCount()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.DirectShow_Filters_ProblemFilters_GetCount();
-            return retval;
+            return ocx.DirectShow_Filters_ProblemFilters_GetCount();
         }
         /// <summary>
         /// Same as DirectShow_Filters_GetItem: index is passed through unchecked.
@@ -103,8 +97,7 @@ namespace AxVideoCapture6AX
         public virtual string DirectShow_Filters_ProblemFilters_GetItem(int index)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
-            string retval = ocx.DirectShow_Filters_ProblemFilters_GetItem(index);
-            return retval;
+            return ocx.DirectShow_Filters_ProblemFilters_GetItem(index);
         }
         /// <summary>
         /// pageType is passed unchanged, so a value outside the SymeTixPropertyPage members reaches
@@ -113,14 +106,12 @@ namespace AxVideoCapture6AX
         public virtual bool DirectShow_Filter_Has_Dialog(string name, VideoCapture6AX.SymeTixPropertyPage pageType)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.DirectShow_Filter_Has_Dialog(name, pageType);
-            return retval;
+            return ocx.DirectShow_Filter_Has_Dialog(name, pageType);
         }
         public virtual int DirectShow_Filter_Merit_Get(string name)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Merit_Get", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.DirectShow_Filter_Merit_Get(name);
-            return retval;
+            return ocx.DirectShow_Filter_Merit_Get(name);
         }
         /// <summary>
         /// Returns the control's bool result as is. The wrapper neither reads back nor caches the
@@ -129,8 +120,7 @@ namespace AxVideoCapture6AX
         public virtual bool DirectShow_Filter_Merit_Set(string name, int merit)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Merit_Set", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.DirectShow_Filter_Merit_Set(name, merit);
-            return retval;
+            return ocx.DirectShow_Filter_Merit_Set(name, merit);
         }
         public virtual void DirectShow_Filter_Show_Dialog(string name, VideoCapture6AX.SymeTixPropertyPage pageType)
         {
@@ -140,8 +130,7 @@ namespace AxVideoCapture6AX
         public virtual int Duration_Frames()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_Frames", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Duration_Frames();
-            return retval;
+            return ocx.Duration_Frames();
         }
         /// <summary>
         /// Duration_Time and Duration_TimeS are separate control calls, each returning int. Neither
@@ -150,20 +139,17 @@ namespace AxVideoCapture6AX
         public virtual int Duration_Time()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_Time", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Duration_Time();
-            return retval;
+            return ocx.Duration_Time();
         }
         public virtual int Duration_TimeS()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Duration_TimeS", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Duration_TimeS();
-            return retval;
+            return ocx.Duration_TimeS();
         }
         public virtual bool DV_Available()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DV_Available", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.DV_Available();
-            return retval;
+            return ocx.DV_Available();
         }
         /// <summary>
         /// cmdID is forwarded unchanged, and the bool result is the control's own.
@@ -171,26 +157,22 @@ namespace AxVideoCapture6AX
         public virtual bool DV_SendCommand(VideoCapture6AX.TxVFDVCommand cmdID)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DV_SendCommand", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.DV_SendCommand(cmdID);
-            return retval;
+            return ocx.DV_SendCommand(cmdID);
         }
         public virtual bool Filter_Exists_Matroska_Muxer()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Exists_Matroska_Muxer", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.Filter_Exists_Matroska_Muxer();
-            return retval;
+            return ocx.Filter_Exists_Matroska_Muxer();
         }
         public virtual bool Filter_Supported_EVR()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Supported_EVR", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.Filter_Supported_EVR();
-            return retval;
+            return ocx.Filter_Supported_EVR();
         }
         public virtual bool Filter_Supported_VMR9()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Filter_Supported_VMR9", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retval = ocx.Filter_Supported_VMR9();
-            return retval;
+            return ocx.Filter_Supported_VMR9();
         }
         /// <summary>
         /// Returns uint, where Frame_GetCurrentI returns int. A value from one must not be stored
@@ -199,8 +181,7 @@ namespace AxVideoCapture6AX
         public virtual uint Frame_GetCurrentH()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Frame_GetCurrentH", AxHost.ActiveXInvokeKind.MethodInvoke);
-            uint retval = ocx.Frame_GetCurrentH();
-            return retval;
+            return ocx.Frame_GetCurrentH();
         }
         /// <summary>
         /// int counterpart of Frame_GetCurrentH.
@@ -208,8 +189,7 @@ namespace AxVideoCapture6AX
         public virtual int Frame_GetCurrentI()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Frame_GetCurrentI", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retval = ocx.Frame_GetCurrentI();
-            return retval;
+            return ocx.Frame_GetCurrentI();
         }
         /// <summary>
         /// format and quality reach the control without range checks. The method returns nothing,

@@ -34,16 +34,14 @@ namespace AxVideoCapture6AX {
             }
             // A false result comes from the component. This wrapper neither throws on it nor
             // retries, so callers must check the return value themselves.
-            bool retVal = this.ocx.Video_CaptureDevice_CrossBar_Connect(inputPin, outputPin, connectRelated);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_Connect(inputPin, outputPin, connectRelated);
         }
 
         public virtual string Video_CaptureDevice_CrossBar_GetConnectedInputForOutput(string outputPin) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_GetConnectedInputForOutput", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_CrossBar_GetConnectedInputForOutput(outputPin);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_GetConnectedInputForOutput(outputPin);
         }
 
         /// <summary>
@@ -54,8 +52,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_GetInputsForOutput_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_CaptureDevice_CrossBar_GetInputsForOutput_GetCount(outputPin);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_GetInputsForOutput_GetCount(outputPin);
         }
 
         /// <summary>
@@ -66,8 +63,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_GetInputsForOutput_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_CrossBar_GetInputsForOutput_GetItem(outputPin, index);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_GetInputsForOutput_GetItem(outputPin, index);
         }
 
         /// <summary>
@@ -91,8 +87,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_Init", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_CrossBar_Init();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_Init();
         }
 
         /// <summary>
@@ -103,16 +98,14 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_Outputs_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_CaptureDevice_CrossBar_Outputs_GetCount();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_Outputs_GetCount();
         }
 
         public virtual string Video_CaptureDevice_CrossBar_Outputs_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_CrossBar_Outputs_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_CrossBar_Outputs_GetItem(index);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_CrossBar_Outputs_GetItem(index);
         }
 
         /// <summary>
@@ -122,8 +115,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_Detect_Type", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            VideoCapture6AX.SymeTixDeviceType retVal = this.ocx.Video_CaptureDevice_Detect_Type();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_Detect_Type();
         }
 
         /// <summary>
@@ -145,8 +137,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_Formats_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_CaptureDevice_Formats_GetCount();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_Formats_GetCount();
         }
 
         /// <summary>
@@ -157,8 +148,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_CaptureDevice_Formats_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_Formats_GetItem(index);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_Formats_GetItem(index);
         }
 
         /// <summary>
@@ -176,8 +166,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevices_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_CaptureDevices_GetCount();
-            return retVal;
+            return this.ocx.Audio_CaptureDevices_GetCount();
         }
 
         /// <summary>
@@ -188,8 +177,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevices_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_CaptureDevices_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_CaptureDevices_GetItem(index);
         }
 
         /// <summary>
@@ -207,16 +195,14 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_Formats_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_CaptureDevice_Formats_GetCount();
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_Formats_GetCount();
         }
 
         public virtual string Audio_CaptureDevice_Formats_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_Formats_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_CaptureDevice_Formats_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_Formats_GetItem(index);
         }
 
         /// <summary>
@@ -234,8 +220,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_Lines_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_CaptureDevice_Lines_GetCount();
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_Lines_GetCount();
         }
 
         /// <summary>
@@ -245,8 +230,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_Lines_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_CaptureDevice_Lines_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_Lines_GetItem(index);
         }
 
         /// <summary>
@@ -257,8 +241,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_SettingsDialog_Exists", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Audio_CaptureDevice_SettingsDialog_Exists();
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_SettingsDialog_Exists();
         }
 
         public virtual void Audio_CaptureDevice_SettingsDialog_Show() {
@@ -276,16 +259,14 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_CaptureDevice_SetVolume", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Audio_CaptureDevice_SetVolume(volume, autoGain);
-            return retVal;
+            return this.ocx.Audio_CaptureDevice_SetVolume(volume, autoGain);
         }
 
         public virtual int Audio_Codecs_GetCount() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Codecs_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_Codecs_GetCount();
-            return retVal;
+            return this.ocx.Audio_Codecs_GetCount();
         }
 
         /// <summary>
@@ -295,8 +276,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Codecs_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_Codecs_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_Codecs_GetItem(index);
         }
 
         /// <summary>
@@ -307,8 +287,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Codec_Has_Dialog", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Audio_Codec_Has_Dialog(name, pageType);
-            return retVal;
+            return this.ocx.Audio_Codec_Has_Dialog(name, pageType);
         }
 
         /// <summary>
@@ -391,8 +370,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_Count", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_Effects_Count();
-            return retVal;
+            return this.ocx.Audio_Effects_Count();
         }
 
         public virtual void Audio_Effects_DS_Chorus(int iD, double delay, double depth, double feedback, double frequency, int phase, bool waveform_Triangle, double wetDryMix) {
@@ -486,8 +464,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_DynamicAmplify_GetCurrentAmp", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(iD);
-            return retVal;
+            return this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(iD);
         }
 
         public virtual void Audio_Effects_EchoDelay(int iD, int delayAmp, int delay, bool highpass, bool killMain, int numDelays) {
@@ -522,8 +499,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_Equalizer_Band_Get", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_Effects_Equalizer_Band_Get(iD, index);
-            return retVal;
+            return this.ocx.Audio_Effects_Equalizer_Band_Get(iD, index);
         }
 
         /// <summary>
@@ -540,8 +516,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_Equalizer_Presets_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_Effects_Equalizer_Presets_GetCount();
-            return retVal;
+            return this.ocx.Audio_Effects_Equalizer_Presets_GetCount();
         }
 
         /// <summary>
@@ -552,8 +527,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_Effects_Equalizer_Presets_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_Effects_Equalizer_Presets_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_Effects_Equalizer_Presets_GetItem(index);
         }
 
         /// <summary>
@@ -691,8 +665,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_OutputDevices_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Audio_OutputDevices_GetCount();
-            return retVal;
+            return this.ocx.Audio_OutputDevices_GetCount();
         }
 
         /// <summary>
@@ -703,8 +676,7 @@ namespace AxVideoCapture6AX {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Audio_OutputDevices_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Audio_OutputDevices_GetItem(index);
-            return retVal;
+            return this.ocx.Audio_OutputDevices_GetItem(index);
         }
     }
 }

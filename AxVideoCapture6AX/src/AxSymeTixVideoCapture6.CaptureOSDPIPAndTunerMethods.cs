@@ -25,8 +25,7 @@ namespace AxVideoCapture6AX
             // The value comes straight from the control without caching, so each call asks the
             // control again. A count read earlier can go stale after RefreshLists or after sources
             // are added or removed.
-            int retVal = this.ocx.WMV_Custom_Video_Codecs_GetCount();
-            return retVal;
+            return this.ocx.WMV_Custom_Video_Codecs_GetCount();
         }
 
         /// <summary>
@@ -40,8 +39,7 @@ namespace AxVideoCapture6AX
             }
             // The index goes to the control as given, with no range check on this side. Any
             // validation or failure for a bad index comes from the control, not from this wrapper.
-            string retVal = this.ocx.WMV_Custom_Video_Codecs_GetItem(index);
-            return retVal;
+            return this.ocx.WMV_Custom_Video_Codecs_GetItem(index);
         }
 
         /// <summary>
@@ -53,8 +51,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Internal_Profiles_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.WMV_Internal_Profiles_GetCount();
-            return retVal;
+            return this.ocx.WMV_Internal_Profiles_GetCount();
         }
 
         /// <summary>
@@ -66,8 +63,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Internal_Profiles_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.WMV_Internal_Profiles_GetItem(index);
-            return retVal;
+            return this.ocx.WMV_Internal_Profiles_GetItem(index);
         }
 
         /// <summary>
@@ -79,8 +75,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_V8_Profiles_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.WMV_V8_Profiles_GetCount();
-            return retVal;
+            return this.ocx.WMV_V8_Profiles_GetCount();
         }
 
         /// <summary>
@@ -94,8 +89,7 @@ namespace AxVideoCapture6AX
             }
             // Description and name are read by separate calls with the same index. To pair them,
             // pass the same index to both, and make no list changes between the two calls.
-            string retVal = this.ocx.WMV_V8_Profiles_GetDescription(index);
-            return retVal;
+            return this.ocx.WMV_V8_Profiles_GetDescription(index);
         }
 
         /// <summary>
@@ -107,8 +101,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_V8_Profiles_GetName", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.WMV_V8_Profiles_GetName(index);
-            return retVal;
+            return this.ocx.WMV_V8_Profiles_GetName(index);
         }
 
         /// <summary>
@@ -149,8 +142,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Mouse_GetCursorPositionX", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Mouse_GetCursorPositionX();
-            return retVal;
+            return this.ocx.Mouse_GetCursorPositionX();
         }
 
         /// <summary>
@@ -162,8 +154,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Mouse_GetCursorPositionY", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Mouse_GetCursorPositionY();
-            return retVal;
+            return this.ocx.Mouse_GetCursorPositionY();
         }
 
         /// <summary>
@@ -218,8 +209,7 @@ namespace AxVideoCapture6AX
             }
             // A false result is returned as is, not raised as an exception. Callers that ignore
             // the bool will not notice a rejected entry.
-            bool retVal = this.ocx.Network_Streaming_Access_AddItem(iP, mask, blocked);
-            return retVal;
+            return this.ocx.Network_Streaming_Access_AddItem(iP, mask, blocked);
         }
 
         public virtual bool Network_Streaming_Access_DeleteItem(int index, bool blocked)
@@ -230,8 +220,7 @@ namespace AxVideoCapture6AX
             }
             // The index is read within the list chosen by blocked. The same number can refer to
             // different entries when the flag differs.
-            bool retVal = this.ocx.Network_Streaming_Access_DeleteItem(index, blocked);
-            return retVal;
+            return this.ocx.Network_Streaming_Access_DeleteItem(index, blocked);
         }
 
         /// <summary>
@@ -243,8 +232,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Network_Streaming_Access_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Network_Streaming_Access_GetCount(blocked);
-            return retVal;
+            return this.ocx.Network_Streaming_Access_GetCount(blocked);
         }
 
         /// <summary>
@@ -256,8 +244,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Network_Streaming_Clients_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Network_Streaming_Clients_GetCount();
-            return retVal;
+            return this.ocx.Network_Streaming_Clients_GetCount();
         }
 
         public virtual void Network_Streaming_Clients_GetInfo(int index, ref int port, ref string networkAddress, ref string dNSName)
@@ -279,8 +266,7 @@ namespace AxVideoCapture6AX
             }
             // Destroy and Init both report success as a bool and never throw on failure, apart
             // from the null-control guard. Check the result before drawing on layers.
-            bool retVal = this.ocx.OSD_Destroy();
-            return retVal;
+            return this.ocx.OSD_Destroy();
         }
 
         public virtual bool OSD_Init()
@@ -289,8 +275,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("OSD_Init", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OSD_Init();
-            return retVal;
+            return this.ocx.OSD_Init();
         }
 
         /// <summary>
@@ -304,8 +289,7 @@ namespace AxVideoCapture6AX
             }
             // Drawing calls take effect on the layer identified by iD. This call commits those
             // changes, so it comes after the Draw_* calls for the same iD.
-            bool retVal = this.ocx.OSD_Layers_Apply(iD);
-            return retVal;
+            return this.ocx.OSD_Layers_Apply(iD);
         }
 
         public virtual void OSD_Layers_Clear()
@@ -325,8 +309,7 @@ namespace AxVideoCapture6AX
             }
             // Layers are addressed by a caller-chosen iD. The same iD must be used in every later
             // Draw, Apply, SetTransparency, GetHBitmap and Delete call for this layer.
-            bool retVal = this.ocx.OSD_Layers_Create(iD, left_, top_, width_, height_);
-            return retVal;
+            return this.ocx.OSD_Layers_Create(iD, left_, top_, width_, height_);
         }
 
         public virtual bool OSD_Layers_Delete(int iD)
@@ -335,8 +318,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("OSD_Layers_Delete", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OSD_Layers_Delete(iD);
-            return retVal;
+            return this.ocx.OSD_Layers_Delete(iD);
         }
 
         /// <summary>
@@ -348,8 +330,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("OSD_Layers_Draw_ImageFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OSD_Layers_Draw_ImageFromFile(iD, filename, left_, top_);
-            return retVal;
+            return this.ocx.OSD_Layers_Draw_ImageFromFile(iD, filename, left_, top_);
         }
 
         /// <summary>
@@ -363,8 +344,7 @@ namespace AxVideoCapture6AX
             }
             // The source rectangle picks a region of the image file, and the destination rectangle
             // places it on the layer. The two sizes are passed separately, so they need not match.
-            bool retVal = this.ocx.OSD_Layers_Draw_ImageFromFileEx(iD, filename, srcLeft, srcTop, srcWidth, srcHeight, destLeft, destTop, destWidth, destHeight);
-            return retVal;
+            return this.ocx.OSD_Layers_Draw_ImageFromFileEx(iD, filename, srcLeft, srcTop, srcWidth, srcHeight, destLeft, destTop, destWidth, destHeight);
         }
 
         /// <summary>
@@ -378,8 +358,7 @@ namespace AxVideoCapture6AX
             }
             // The color key is a packed unsigned 32-bit color passed as given. No conversion from
             // System.Drawing.Color is done here.
-            bool retVal = this.ocx.OSD_Layers_Draw_ImageFromFile_Trans(iD, filename, left_, top_, colorKey);
-            return retVal;
+            return this.ocx.OSD_Layers_Draw_ImageFromFile_Trans(iD, filename, left_, top_, colorKey);
         }
 
         /// <summary>
@@ -391,8 +370,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("OSD_Layers_Draw_ImageFromFile_TransEx", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.OSD_Layers_Draw_ImageFromFile_TransEx(iD, filename, srcLeft, srcTop, srcWidth, srcHeight, destLeft, destTop, destWidth, destHeight, colorKey);
-            return retVal;
+            return this.ocx.OSD_Layers_Draw_ImageFromFile_TransEx(iD, filename, srcLeft, srcTop, srcWidth, srcHeight, destLeft, destTop, destWidth, destHeight, colorKey);
         }
 
         public virtual bool OSD_Layers_Draw_Text(int iD, int left_, int top_, string text, string fontName, int fontSize, bool fontBold, bool fontItalic, bool fontUnderline, bool fontStrikeOut, uint fontColor, byte fontColorAlpha)
@@ -403,8 +381,7 @@ namespace AxVideoCapture6AX
             }
             // The font color is packed into a uint, and its alpha is passed as a separate byte.
             // Both go to the control unchanged.
-            bool retVal = this.ocx.OSD_Layers_Draw_Text(iD, left_, top_, text, fontName, fontSize, fontBold, fontItalic, fontUnderline, fontStrikeOut, fontColor, fontColorAlpha);
-            return retVal;
+            return this.ocx.OSD_Layers_Draw_Text(iD, left_, top_, text, fontName, fontSize, fontBold, fontItalic, fontUnderline, fontStrikeOut, fontColor, fontColorAlpha);
         }
 
         /// <summary>
@@ -418,8 +395,7 @@ namespace AxVideoCapture6AX
             }
             // The handle comes back through out, so the caller gets a value even when the result
             // is false. Read the result before using the handle.
-            bool retVal = this.ocx.OSD_Layers_GetHBitmap(iD, out hBmp);
-            return retVal;
+            return this.ocx.OSD_Layers_GetHBitmap(iD, out hBmp);
         }
 
         /// <summary>
@@ -433,8 +409,7 @@ namespace AxVideoCapture6AX
             }
             // This is the same query with the handle typed as a signed int instead of uint. Pick
             // the overload that matches the caller's handle type, so no cast is needed.
-            bool retVal = this.ocx.OSD_Layers_GetHBitmapI(iD, out hBmp);
-            return retVal;
+            return this.ocx.OSD_Layers_GetHBitmapI(iD, out hBmp);
         }
 
         public virtual bool OSD_Layers_SetTransparency(int iD, int param2)
@@ -445,8 +420,7 @@ namespace AxVideoCapture6AX
             }
             // The second argument is passed unnamed and unchanged. Its range is set by the
             // control, not checked here.
-            bool retVal = this.ocx.OSD_Layers_SetTransparency(iD, param2);
-            return retVal;
+            return this.ocx.OSD_Layers_SetTransparency(iD, param2);
         }
 
         /// <summary>
@@ -460,8 +434,7 @@ namespace AxVideoCapture6AX
             }
             // Only the bool result reports whether the rename was accepted. No exception is raised
             // for a refusal.
-            bool retVal = this.ocx.OutputFilename_ChangeOnTheFly(filename);
-            return retVal;
+            return this.ocx.OutputFilename_ChangeOnTheFly(filename);
         }
 
         public virtual void Pause()
@@ -487,8 +460,7 @@ namespace AxVideoCapture6AX
             }
             // The source rectangle is given in output coordinates along with the device selection.
             // A false result means the source was not added.
-            bool retVal = this.ocx.PIP_Sources_Add_VideoCaptureDevice(deviceName, format, useBestFormat, frameRate, input, left_, top_, width_, height_);
-            return retVal;
+            return this.ocx.PIP_Sources_Add_VideoCaptureDevice(deviceName, format, useBestFormat, frameRate, input, left_, top_, width_, height_);
         }
 
         /// <summary>
@@ -511,8 +483,7 @@ namespace AxVideoCapture6AX
             }
             // Sources are addressed by index, so the positions of later sources may shift after a
             // delete. Re-read indexes before issuing SetSourcePosition or SetSourceSettings.
-            bool retVal = this.ocx.PIP_Sources_Delete(index);
-            return retVal;
+            return this.ocx.PIP_Sources_Delete(index);
         }
 
         public virtual bool PIP_Sources_Device_GetCrossbar(string deviceName)
@@ -523,8 +494,7 @@ namespace AxVideoCapture6AX
             }
             // This call loads the crossbar for the named device. GetCrossbar_GetCount and
             // GetCrossbar_GetItem read what it loaded, so it must come first.
-            bool retVal = this.ocx.PIP_Sources_Device_GetCrossbar(deviceName);
-            return retVal;
+            return this.ocx.PIP_Sources_Device_GetCrossbar(deviceName);
         }
 
         /// <summary>
@@ -536,8 +506,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_Device_GetCrossbar_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.PIP_Sources_Device_GetCrossbar_GetCount();
-            return retVal;
+            return this.ocx.PIP_Sources_Device_GetCrossbar_GetCount();
         }
 
         /// <summary>
@@ -549,8 +518,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_Device_GetCrossbar_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.PIP_Sources_Device_GetCrossbar_GetItem(index);
-            return retVal;
+            return this.ocx.PIP_Sources_Device_GetCrossbar_GetItem(index);
         }
         
         /// <summary>
@@ -563,8 +531,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_SetSourcePosition", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Sources_SetSourcePosition(index, left_, top_, width_, height_);
-            return retVal;
+            return this.ocx.PIP_Sources_SetSourcePosition(index, left_, top_, width_, height_);
         }
 
         public virtual void PIP_Background_Color_Set(uint color)
@@ -636,8 +603,7 @@ namespace AxVideoCapture6AX
             }
             // Only the output rectangle is passed here. Any other settings for the camera source
             // are not part of this call.
-            bool retVal = this.ocx.PIP_Sources_Add_IPCamera(outLeft, outTop, outWidth, outHeight);
-            return retVal;
+            return this.ocx.PIP_Sources_Add_IPCamera(outLeft, outTop, outWidth, outHeight);
         }
 
         public virtual bool PIP_Sources_Add_ScreenSource(int outLeft, int outTop, int outWidth, int outHeight)
@@ -646,8 +612,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_Add_ScreenSource", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Sources_Add_ScreenSource(outLeft, outTop, outWidth, outHeight);
-            return retVal;
+            return this.ocx.PIP_Sources_Add_ScreenSource(outLeft, outTop, outWidth, outHeight);
         }
 
         /// <summary>
@@ -659,8 +624,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_ScreenSource_Update", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Sources_ScreenSource_Update(index, left_, top_, grabMouseCursor);
-            return retVal;
+            return this.ocx.PIP_Sources_ScreenSource_Update(index, left_, top_, grabMouseCursor);
         }
 
         public virtual bool PIP_Sources_SetSourceSettings(int index, int transparency, bool flipX, bool flipY)
@@ -670,8 +634,7 @@ namespace AxVideoCapture6AX
                 throw new AxHost.InvalidActiveXStateException("PIP_Sources_SetSourceSettings", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // Transparency and the flip flags apply to the source at this index only.
-            bool retVal = this.ocx.PIP_Sources_SetSourceSettings(index, transparency, flipX, flipY);
-            return retVal;
+            return this.ocx.PIP_Sources_SetSourceSettings(index, transparency, flipX, flipY);
         }
 
         public virtual void RefreshLists(bool devices, bool codecs, bool filters)
@@ -747,8 +710,7 @@ namespace AxVideoCapture6AX
             }
             // The filter type selects which list is counted. Pass the same filterType to GetItem
             // so the indexes line up with this count.
-            int retVal = this.ocx.Special_Filters_GetCount(filterType);
-            return retVal;
+            return this.ocx.Special_Filters_GetCount(filterType);
         }
 
         /// <summary>
@@ -760,8 +722,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Special_Filters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Special_Filters_GetItem(filterType, index);
-            return retVal;
+            return this.ocx.Special_Filters_GetItem(filterType, index);
         }
 
         public virtual void Start()
@@ -813,8 +774,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Countries_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.TVTuner_Countries_GetCount();
-            return retVal;
+            return this.ocx.TVTuner_Countries_GetCount();
         }
 
         /// <summary>
@@ -826,8 +786,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Countries_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.TVTuner_Countries_GetItem(index);
-            return retVal;
+            return this.ocx.TVTuner_Countries_GetItem(index);
         }
 
         /// <summary>
@@ -841,8 +800,7 @@ namespace AxVideoCapture6AX
             }
             // The country string is passed as given. Use a name returned by
             // TVTuner_Countries_GetItem so it matches the control's list.
-            string retVal = this.ocx.TVTuner_Countries_GetPreferredFormatForCountry(country);
-            return retVal;
+            return this.ocx.TVTuner_Countries_GetPreferredFormatForCountry(country);
         }
 
         public virtual int TVTuner_Devices_GetCount()
@@ -851,8 +809,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Devices_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.TVTuner_Devices_GetCount();
-            return retVal;
+            return this.ocx.TVTuner_Devices_GetCount();
         }
 
         public virtual string TVTuner_Devices_GetItem(int index)
@@ -861,8 +818,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Devices_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.TVTuner_Devices_GetItem(index);
-            return retVal;
+            return this.ocx.TVTuner_Devices_GetItem(index);
         }
 
         public virtual int TVTuner_Modes_GetCount()
@@ -871,8 +827,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Modes_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.TVTuner_Modes_GetCount();
-            return retVal;
+            return this.ocx.TVTuner_Modes_GetCount();
         }
 
         public virtual string TVTuner_Modes_GetItem(int index)
@@ -881,8 +836,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_Modes_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.TVTuner_Modes_GetItem(index);
-            return retVal;
+            return this.ocx.TVTuner_Modes_GetItem(index);
         }
 
         public virtual void TVTuner_Read()
@@ -922,8 +876,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_TVFormats_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.TVTuner_TVFormats_GetCount();
-            return retVal;
+            return this.ocx.TVTuner_TVFormats_GetCount();
         }
 
         /// <summary>
@@ -935,8 +888,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("TVTuner_TVFormats_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.TVTuner_TVFormats_GetItem(index);
-            return retVal;
+            return this.ocx.TVTuner_TVFormats_GetItem(index);
         }
 
         /// <summary>
@@ -950,8 +902,7 @@ namespace AxVideoCapture6AX
             }
             // The device list may change after RefreshLists. Read this count and the items by
             // index after the most recent refresh.
-            int retVal = this.ocx.Video_CaptureDevices_GetCount();
-            return retVal;
+            return this.ocx.Video_CaptureDevices_GetCount();
         }
 
         /// <summary>
@@ -963,8 +914,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevices_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevices_GetItem(index);
-            return retVal;
+            return this.ocx.Video_CaptureDevices_GetItem(index);
         }
     }
 }

@@ -20,8 +20,7 @@ namespace AxVideoCapture6AX
                 // property get or set.
                 throw new AxHost.InvalidActiveXStateException("UseRightToLeftReading", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.UseRightToLeftReading();
-            return retVal;
+            return this.ocx.UseRightToLeftReading();
         }
 
         public virtual bool UseRightToLeftScrollBar()
@@ -30,8 +29,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("UseRightToLeftScrollBar", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.UseRightToLeftScrollBar();
-            return retVal;
+            return this.ocx.UseRightToLeftScrollBar();
         }
 
         /// <summary>
@@ -62,8 +60,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("DrawTextBiDiModeFlagsReadingOnly", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.DrawTextBiDiModeFlagsReadingOnly();
-            return retVal;
+            return this.ocx.DrawTextBiDiModeFlagsReadingOnly();
         }
 
         public virtual void InitiateAction()
@@ -81,8 +78,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("IsRightToLeft", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.IsRightToLeft();
-            return retVal;
+            return this.ocx.IsRightToLeft();
         }
 
         /// <summary>
@@ -95,8 +91,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_FrameRates_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_CaptureDevice_FrameRates_GetCount();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_FrameRates_GetCount();
         }
 
         /// <summary>
@@ -109,8 +104,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_FrameRates_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_FrameRates_GetItem(index);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_FrameRates_GetItem(index);
         }
 
         public virtual string Video_CaptureDevice_GetDeviceID(int index)
@@ -119,8 +113,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_GetDeviceID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_GetDeviceID(index);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_GetDeviceID(index);
         }
 
         /// <summary>
@@ -142,8 +135,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_HasInternalAudioOutput", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_HasInternalAudioOutput();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_HasInternalAudioOutput();
         }
 
         public virtual void Video_CaptureDevice_InternalMPEGEncoder_ShowDialog()
@@ -161,8 +153,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_SettingsDialog_Exists", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_SettingsDialog_Exists();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_SettingsDialog_Exists();
         }
 
         /// <summary>
@@ -184,8 +175,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_SignalPresent", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_SignalPresent();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_SignalPresent();
         }
 
         public virtual string Video_CaptureDevice_TV_Tuner_Name()
@@ -194,8 +184,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_TV_Tuner_Name", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_CaptureDevice_TV_Tuner_Name();
-            return retVal;
+            return this.ocx.Video_CaptureDevice_TV_Tuner_Name();
         }
 
         public virtual bool Video_CaptureDevice_VideoAdjust_GetRanges(VideoCapture6AX.SymeTixVideoCapAdjust adjustType, out int min, out int max, out int steppingDelta, out int @default, out bool auto)
@@ -204,8 +193,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_VideoAdjust_GetRanges", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_VideoAdjust_GetRanges(adjustType, out min, out max, out steppingDelta, out @default, out auto);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_VideoAdjust_GetRanges(adjustType, out min, out max, out steppingDelta, out @default, out auto);
         }
 
         /// <summary>
@@ -218,8 +206,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Video_CaptureDevice_VideoAdjust_GetRanges", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Video_CaptureDevice_VideoAdjust_GetRanges(deviceName, adjustType, out min, out max, out steppingDelta, out @default, out auto);
-            return retVal;
+            return this.ocx.PIP_Video_CaptureDevice_VideoAdjust_GetRanges(deviceName, adjustType, out min, out max, out steppingDelta, out @default, out auto);
         }
 
         /// <summary>
@@ -232,8 +219,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_VideoAdjust_GetValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_VideoAdjust_GetValue(adjustType, out param2, out auto);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_VideoAdjust_GetValue(adjustType, out param2, out auto);
         }
 
         public virtual bool PIP_Video_CaptureDevice_VideoAdjust_GetValue(string deviceName, VideoCapture6AX.SymeTixVideoCapAdjust adjustType, out int param3, out bool auto)
@@ -242,8 +228,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Video_CaptureDevice_VideoAdjust_GetValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Video_CaptureDevice_VideoAdjust_GetValue(deviceName, adjustType, out param3, out auto);
-            return retVal;
+            return this.ocx.PIP_Video_CaptureDevice_VideoAdjust_GetValue(deviceName, adjustType, out param3, out auto);
         }
 
         /// <summary>
@@ -256,8 +241,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_CaptureDevice_VideoAdjust_SetValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_CaptureDevice_VideoAdjust_SetValue(adjustType, param2, auto);
-            return retVal;
+            return this.ocx.Video_CaptureDevice_VideoAdjust_SetValue(adjustType, param2, auto);
         }
 
         /// <summary>
@@ -270,8 +254,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("PIP_Video_CaptureDevice_VideoAdjust_SetValue", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PIP_Video_CaptureDevice_VideoAdjust_SetValue(deviceName, adjustType, param3, auto);
-            return retVal;
+            return this.ocx.PIP_Video_CaptureDevice_VideoAdjust_SetValue(deviceName, adjustType, param3, auto);
         }
 
         public virtual int Video_Codecs_GetCount()
@@ -280,8 +263,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Codecs_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_Codecs_GetCount();
-            return retVal;
+            return this.ocx.Video_Codecs_GetCount();
         }
 
         public virtual string Video_Codecs_GetItem(int index)
@@ -290,8 +272,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Codecs_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_Codecs_GetItem(index);
-            return retVal;
+            return this.ocx.Video_Codecs_GetItem(index);
         }
 
         /// <summary>
@@ -304,8 +285,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Codec_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_Codec_Has_Dialog(name, pageType);
-            return retVal;
+            return this.ocx.Video_Codec_Has_Dialog(name, pageType);
         }
 
         public virtual void Video_Codec_Show_Dialog(string name, VideoCapture6AX.SymeTixPropertyPage pageType)
@@ -585,8 +565,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Filters_Add", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_Filters_Add(name);
-            return retVal;
+            return this.ocx.Video_Filters_Add(name);
         }
 
         public virtual void Video_Filters_Clear()
@@ -608,8 +587,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Filters_Delete", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Video_Filters_Delete(name);
-            return retVal;
+            return this.ocx.Video_Filters_Delete(name);
         }
 
         /// <summary>
@@ -631,8 +609,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Renderer_Deinterlace_Modes_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Video_Renderer_Deinterlace_Modes_GetCount();
-            return retVal;
+            return this.ocx.Video_Renderer_Deinterlace_Modes_GetCount();
         }
 
         public virtual string Video_Renderer_Deinterlace_Modes_GetItem(int index)
@@ -641,8 +618,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Renderer_Deinterlace_Modes_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.Video_Renderer_Deinterlace_Modes_GetItem(index);
-            return retVal;
+            return this.ocx.Video_Renderer_Deinterlace_Modes_GetItem(index);
         }
 
         public virtual int WMV_Custom_Audio_Codecs_GetCount()
@@ -651,8 +627,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Codecs_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.WMV_Custom_Audio_Codecs_GetCount();
-            return retVal;
+            return this.ocx.WMV_Custom_Audio_Codecs_GetCount();
         }
 
         public virtual string WMV_Custom_Audio_Codecs_GetItem(int index)
@@ -661,8 +636,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Codecs_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.WMV_Custom_Audio_Codecs_GetItem(index);
-            return retVal;
+            return this.ocx.WMV_Custom_Audio_Codecs_GetItem(index);
         }
 
         /// <summary>
@@ -675,8 +649,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Formats_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.WMV_Custom_Audio_Formats_GetCount(codecName);
-            return retVal;
+            return this.ocx.WMV_Custom_Audio_Formats_GetCount(codecName);
         }
 
         public virtual string WMV_Custom_Audio_Formats_GetItem(string codecName, int index)
@@ -685,8 +658,7 @@ namespace AxVideoCapture6AX
             {
                 throw new AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Formats_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.WMV_Custom_Audio_Formats_GetItem(codecName, index);
-            return retVal;
+            return this.ocx.WMV_Custom_Audio_Formats_GetItem(codecName, index);
         }
 
         /// <summary>
